@@ -227,6 +227,16 @@ Public Class BatteryFrm
 #Region "Standard Item"
 
     ''' <summary>
+    ''' The dialog's two modes; MainFrm names them addNew and modifyIt.
+    ''' </summary>
+    Public Enum FormMode
+        Insert
+        Update
+        addNew = Insert
+        modifyIt = Update
+    End Enum
+
+    ''' <summary>
     ''' Load reads OpenMode, and in Update mode CurrentCode, so the caller must set both before the
     ''' form is shown.
     ''' </summary>

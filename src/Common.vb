@@ -100,6 +100,30 @@ Module DataStore
         ui.Columns.Add("ؿٳ", System.Type.GetType("耀"))
         Database.Tables.Add(ui)
 
+        ui = New DataTable
+        ui.TableName = "tblMessages"
+        ui.Columns.Add("MsgID", System.Type.GetType("System.Int32"))
+        ui.Columns.Add("Description", System.Type.GetType("System.String"))
+        ui.Columns.Add("Type", System.Type.GetType("System.String"))
+        Database.Tables.Add(ui)
+
+        ui = New DataTable
+        ui.TableName = "tblNotInCOllMDG_DCS"
+        ui.Columns.Add("MsgID", System.Type.GetType("System.Int32"))
+        ui.Columns.Add("TimeInsert", System.Type.GetType("System.DateTime"))
+        ui.Columns.Add("FirstLine", System.Type.GetType("System.String"))
+        ui.Columns.Add("StageNo", System.Type.GetType("System.Int32"))
+        ui.Columns.Add("LinkMasterID", System.Type.GetType("System.Int32"))
+        ui.Columns.Add("LinkLevel", System.Type.GetType("System.Int32"))
+        ui.Columns.Add("OKRequest", System.Type.GetType("System.String"))
+        ui.Columns.Add("ProcTime", System.Type.GetType("System.Int32"))
+        ui.Columns.Add("UserOrProc", System.Type.GetType("System.String"))
+        ui.Columns.Add("LinkName", System.Type.GetType("System.String"))
+        ui.Columns.Add("LinkSum", System.Type.GetType("System.String"))
+        ui.Columns.Add("LinkType", System.Type.GetType("System.String"))
+        ui.Columns.Add("LinkInfo", System.Type.GetType("System.String"))
+        Database.Tables.Add(ui)
+
         Database.DataSetName = "睼"
 
         If Not System.IO.Directory.Exists(GetDataFolder()) Then

@@ -105,15 +105,7 @@ Public Class EventFrm
 
         '  Add list items to batteryBox
         '
-        Me.SeriesComboBox2.Items.Add(New ComboItem(String.Empty, CStr(0)))
-        Me.SeriesComboBox2.Items.Add(New ComboItem(DataStore.Identity(StringLookup.GetString(-508886991)), CStr(1)))
-        Me.SeriesComboBox2.Items.Add(New ComboItem(DataStore.Identity(StringLookup.GetString(-508886973)), CStr(2)))
-        Me.SeriesComboBox2.Items.Add(New ComboItem(DataStore.Identity(StringLookup.GetString(-508886931)), CStr(3)))
-        Me.SeriesComboBox2.Items.Add(New ComboItem(DataStore.Identity(StringLookup.GetString(-508886913)), CStr(4)))
-        Me.SeriesComboBox2.Items.Add(New ComboItem(DataStore.Identity(StringLookup.GetString(-508886903)), CStr(5)))
-        Me.SeriesComboBox2.Items.Add(New ComboItem(DataStore.Identity(StringLookup.GetString(-508886885)), CStr(6)))
-        Me.SeriesComboBox2.Items.Add(New ComboItem(DataStore.Identity(StringLookup.GetString(-508886875)), CStr(7)))
-        Me.SeriesComboBox2.Items.Add(New ComboItem(DataStore.Identity(StringLookup.GetString(-508886857)), CStr(8)))
+        Me.SeriesComboBox2.AddSeriesItems()
 
         '  Disable editing of several fields
         '
@@ -145,7 +137,7 @@ Public Class EventFrm
             Me.m_drEvent(StringLookup.GetString(-508886436)) = System.DBNull.Value
         End If
 
-        Me.m_drEvent(StringLookup.GetString(-508885946)) = CType(Me.EventComboBox.SelectedItem, ComboItem).Value
+        Me.m_drEvent(StringLookup.GetString(-508885946)) = CType(Me.EventComboBox.SelectedItem, ComboItem).GetId
 
         If Me.ModelComboBox.Text <> String.Empty Then
             Me.m_drEvent(StringLookup.GetString(-508886445)) = Me.ModelComboBox.Text
@@ -165,7 +157,7 @@ Public Class EventFrm
 
         ' The blank series item is never written, so its value "0" never reaches the row; a blank
         ' selection leaves the null set above.
-        If Not Me.SeriesComboBox2.Text = String.Empty Then Me.m_drEvent(StringLookup.GetString(-508886393)) = CType(Me.SeriesComboBox2.SelectedItem, ComboItem).Value
+        If Not Me.SeriesComboBox2.Text = String.Empty Then Me.m_drEvent(StringLookup.GetString(-508886393)) = CType(Me.SeriesComboBox2.SelectedItem, ComboItem).GetId
 
         '  If no model is specified for this event type
         '  set the default battery model

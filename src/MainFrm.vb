@@ -7,6 +7,17 @@ Partial Public Class MainFrm
     Private WithEvents ModelInfo As New TimeReportView
     Private ActualModel As String
 
+    ' The battery table and the event table, by the lookups BatteryFrm and EventFrm use for them.
+    Public Shared ReadOnly FNBatteries As String = StringLookup.GetString(-508883511)
+    Public Shared ReadOnly FNModels As String = StringLookup.GetString(-508885808)
+    ' The model list that ModelFrm edits, ItemListView lists and the tree shows under Models.
+    Public Const FNModelsList As String = "tblMessages"
+    Public Const TblModels As String = FNModelsList
+    Public Const ModelCol As String = "Description"
+    Public Const ModelTypeCol As String = "Type"
+    Public Const ChgInvalidInput As String = "This model name is not allowed."
+    Public Const ChgSelectFirst As String = "Select a model in the list first."
+
     Public Sub New()
         InitializeComponent()
     End Sub

@@ -47,7 +47,7 @@ Public Class ModelFrm
 
         Dim dRow As DataRow = DataStore.Database.Tables(MainFrm.TblModels).NewRow
         dRow(MainFrm.ModelCol) = Me.DescriptionBox.Text
-        dRow(MainFrm.ModelTypeCol) = CType(Me.ModelTypeBox.SelectedItem, ComboItem).BatteryTag
+        dRow(MainFrm.ModelTypeCol) = CType(Me.ModelTypeBox.SelectedItem, ComboItem).GetId
         DataStore.Database.Tables(MainFrm.TblModels).Rows.Add(dRow)
         ' The new row is committed at once, so it does not stay marked as added.
         DataStore.Database.Tables(MainFrm.TblModels).AcceptChanges()
