@@ -315,7 +315,6 @@ Partial Class EventFrm
         'RunTimeMaskBox2
         '
         Me.RunTimeMaskBox2.Location = New System.Drawing.Point(128, 74)
-        Me.RunTimeMaskBox2.Mask = "#,###"
         Me.RunTimeMaskBox2.Name = "ChargingBox"
         Me.RunTimeMaskBox2.ResetOnSpace = False
         Me.RunTimeMaskBox2.Size = New System.Drawing.Size(55, 20)

@@ -5,8 +5,9 @@ Public Class TimeSpanTextBox
     Private Seconds As String
 
     Public Sub New()
-        Me.Mask = ""
-        ' Unfilled positions show as "_" in Text; LostFocus turns them into zeros.
+        ' Six digit positions, HH:MM:SS. Unfilled positions show as "_" in Text; LostFocus turns
+        ' them into zeros.
+        Me.Mask = "00:00:00"
         Me.PromptChar = "_"c
         Me.TextMaskFormat = MaskFormat.IncludePrompt
         Me.SkipLiterals = False
@@ -36,7 +37,7 @@ Public Class TimeSpanTextBox
                 Hours = CStr(Value \ 3600)
                 Minutes = CStr((Value - CDbl(Hours) * 3600) \ 60)
                 Seconds = CStr(Value - CDbl(Hours) * 3600 - CDbl(Minutes) * 60)
-                MyBase.Text = Format(CInt(Hours), "") & "" & Format(CInt(Minutes), "") & "" & Format(CInt(Seconds), "")
+                MyBase.Text = Format(CInt(Hours), "00") & "" & Format(CInt(Minutes), "00") & "" & Format(CInt(Seconds), "00")
             End If
         Catch ex As Exception
 
@@ -63,7 +64,8 @@ Public Class TimeSpanTextBox
             Seconds = ""
         End If
 
-        MyBase.Text = Format(CInt(Hours), "") & Format(CInt(Minutes), "") & Format(CInt(Seconds), "")
+        ' A part emptied above shows as zero and makes GetTotalSeconds read 0.
+        MyBase.Text = Format(Val(Hours), "00") & Format(Val(Minutes), "00") & Format(Val(Seconds), "00")
 
     End Sub
 

@@ -63,14 +63,18 @@ Public Class RuleTests
     Public Sub TimeSpanTextBoxKeepsTheSecondsAndReadsHoursMinutesSeconds()
         Dim Box As New TimeSpanTextBox
         Box.SetTotalSeconds(3723)
-        Assert.That(Box.GetTotalSeconds(), [Is].EqualTo(3723))
+        Assert.That({Box.Text, CStr(Box.GetTotalSeconds())}, [Is].EqualTo({"010203", "3723"}))
         Box.SetTotalSeconds(0)
         Assert.That(Box.GetTotalSeconds(), [Is].EqualTo(0))
 
-        Box.Text = "0102__"
+        ' Unfilled positions count as zeros.
+        Box.Text = "0102"
         Raise(Box, "OnLostFocus", EventArgs.Empty)
-        Assert.That(Box.GetTotalSeconds(), [Is].EqualTo(3720))
-        Assert.That(Box.Text, [Is].EqualTo("120"))
+        Assert.That({Box.Text, CStr(Box.GetTotalSeconds())}, [Is].EqualTo({"010200", "3720"}))
+        ' More than 59 minutes is no time.
+        Box.Text = "017503"
+        Raise(Box, "OnLostFocus", EventArgs.Empty)
+        Assert.That(Box.GetTotalSeconds(), [Is].EqualTo(0))
     End Sub
 
     <Test>

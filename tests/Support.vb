@@ -1,10 +1,25 @@
 Imports System.Reflection
 
 ''' <summary>
+''' Keeps the errors of event handlers for Dismiss to report, instead of the run-time's error
+''' dialog, whose Quit (the answer Dismiss would give it) ends the whole test run.
+''' </summary>
+<SetUpFixture>
+Public Class Everything
+    Public Shared ReadOnly HandlerErrors As New List(Of Exception)
+
+    <OneTimeSetUp>
+    Public Sub KeepErrors()
+        AddHandler Application.ThreadException, Sub(Sender, Args) HandlerErrors.Add(Args.Exception)
+    End Sub
+End Class
+
+''' <summary>
 ''' Test helpers: a data set built the way the program's tables hold their rows, and a watcher
 ''' that answers the modal windows a call opens.
 ''' </summary>
 Public Module Support
+
 
     ' The key table that DataStore.RefreshStore stamps, by the name and fields DataStore gives it.
     Private Const KeyTable As String = "ፘ牚硌㤝渷䈉僋蔍恏ἑ㈓僕㬗☙΋ᨛؓㄾ籀薂"
@@ -91,6 +106,7 @@ Public Module Support
                                        End If
                                    Next
                                End Sub
+        Everything.HandlerErrors.Clear()
         Watch.Start()
         Try
             Action()
@@ -98,6 +114,9 @@ Public Module Support
             Watch.Stop()
             Watch.Dispose()
         End Try
+        If Everything.HandlerErrors.Count > 0 Then
+            Throw New AggregateException(Everything.HandlerErrors)
+        End If
         Return Said
     End Function
 
