@@ -16,9 +16,7 @@ Partial Class BatteryDetailsPanel
 
     Private components As System.ComponentModel.IContainer
 
-    'NOTE: The following procedure is required by the Windows Form Designer
-    'It can be modified using the Windows Form Designer.
-    'Do not modify it using the code editor.
+    'NOTA: la procedura che segue è richiesta da Progettazione Windows Form
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
@@ -203,7 +201,6 @@ Partial Class BatteryDetailsPanel
         Me.CodeLabel.Location = New System.Drawing.Point(100, 32)
         Me.CodeLabel.Name = "CodeLabel"
         Me.CodeLabel.TabIndex = 2
-        Me.CodeLabel.Text = ""
         '
         'Label1
         '
@@ -220,7 +217,6 @@ Partial Class BatteryDetailsPanel
         Me.BrandLabel.Location = New System.Drawing.Point(100, 54)
         Me.BrandLabel.Name = "BrandLabel"
         Me.BrandLabel.TabIndex = 4
-        Me.BrandLabel.Text = ""
         '
         'Label4
         '
@@ -237,7 +233,6 @@ Partial Class BatteryDetailsPanel
         Me.TypeLabel.Location = New System.Drawing.Point(100, 76)
         Me.TypeLabel.Name = "TypeLabel"
         Me.TypeLabel.TabIndex = 6
-        Me.TypeLabel.Text = ""
         '
         'Label5
         '
@@ -254,7 +249,6 @@ Partial Class BatteryDetailsPanel
         Me.CapacityLabel.Location = New System.Drawing.Point(100, 98)
         Me.CapacityLabel.Name = "CapacityLabel"
         Me.CapacityLabel.TabIndex = 8
-        Me.CapacityLabel.Text = ""
         '
         'Label6
         '
@@ -271,7 +265,6 @@ Partial Class BatteryDetailsPanel
         Me.DischargeLabel.Location = New System.Drawing.Point(100, 120)
         Me.DischargeLabel.Name = "DischargeLabel"
         Me.DischargeLabel.TabIndex = 10
-        Me.DischargeLabel.Text = ""
         '
         'Label7
         '
@@ -288,7 +281,6 @@ Partial Class BatteryDetailsPanel
         Me.DestinationLabel.Location = New System.Drawing.Point(390, 32)
         Me.DestinationLabel.Name = "DestinationLabel"
         Me.DestinationLabel.TabIndex = 12
-        Me.DestinationLabel.Text = ""
         '
         'Label14
         '
@@ -305,7 +297,6 @@ Partial Class BatteryDetailsPanel
         Me.CyclesLabel.Location = New System.Drawing.Point(390, 54)
         Me.CyclesLabel.Name = "CyclesLabel"
         Me.CyclesLabel.TabIndex = 14
-        Me.CyclesLabel.Text = ""
         '
         'Label3
         '
@@ -322,7 +313,6 @@ Partial Class BatteryDetailsPanel
         Me.PurchaseLabel.Location = New System.Drawing.Point(390, 76)
         Me.PurchaseLabel.Name = "PurchaseLabel"
         Me.PurchaseLabel.TabIndex = 16
-        Me.PurchaseLabel.Text = ""
         '
         'Label15
         '
@@ -339,7 +329,6 @@ Partial Class BatteryDetailsPanel
         Me.PriceLabel.Location = New System.Drawing.Point(390, 98)
         Me.PriceLabel.Name = "PriceLabel"
         Me.PriceLabel.TabIndex = 18
-        Me.PriceLabel.Text = ""
         '
         'Label8
         '
@@ -356,7 +345,6 @@ Partial Class BatteryDetailsPanel
         Me.LastEventLabel.Location = New System.Drawing.Point(390, 120)
         Me.LastEventLabel.Name = "LastEventLabel"
         Me.LastEventLabel.TabIndex = 20
-        Me.LastEventLabel.Text = ""
         '
         'Label9
         '
@@ -703,7 +691,6 @@ Partial Class BatteryDetailsPanel
         Me.TotalEventLabel.Location = New System.Drawing.Point(110, 335)
         Me.TotalEventLabel.Name = "TotalEventLabel"
         Me.TotalEventLabel.TabIndex = 55
-        Me.TotalEventLabel.Text = ""
         '
         'Label19
         '
@@ -722,7 +709,6 @@ Partial Class BatteryDetailsPanel
         Me.TotalRuntimeLabel.Location = New System.Drawing.Point(310, 335)
         Me.TotalRuntimeLabel.Name = "TotalRuntimeLabel"
         Me.TotalRuntimeLabel.TabIndex = 57
-        Me.TotalRuntimeLabel.Text = ""
         '
         'Label21
         '
@@ -741,7 +727,6 @@ Partial Class BatteryDetailsPanel
         Me.AverageTimeLabel.Location = New System.Drawing.Point(510, 335)
         Me.AverageTimeLabel.Name = "AverageTimeLabel"
         Me.AverageTimeLabel.TabIndex = 59
-        Me.AverageTimeLabel.Text = ""
         '
         'ToolTips
         '
