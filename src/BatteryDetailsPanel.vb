@@ -70,7 +70,7 @@ Partial Public Class BatteryDetailsPanel
     End Sub
 
     ''' <summary>
-    ''' Shows the battery whose code is the node's tag, the date of its last event and its events.
+    ''' Shows the battery whose id is the node's tag, the date of its last event and its events.
     ''' </summary>
     Public Sub LoadValues(ByVal Node As TreeNode)
         Dim Battery As DataRow = FindBattery(Node)
@@ -185,7 +185,7 @@ Partial Public Class BatteryDetailsPanel
             LastId = Math.Max(LastId, DataStore.ConvertToInt(BatteryEvent("indEvent")))
         Next
         NewEvent("indEvent") = LastId + 1
-        NewEvent(StringLookup.GetString(-508883490)) = DataStore.ConvertToString(CurrentNode.Tag)
+        NewEvent(My.Resources.IdColumn) = DataStore.ConvertToString(CurrentNode.Tag)
         NewEvent(StringLookup.GetString(-508886453)) = EventDateBox.Value
         If sender Is ChargedButton Then
             NewEvent(StringLookup.GetString(-508885946)) = StringLookup.GetString(-508883831)
@@ -255,11 +255,11 @@ Partial Public Class BatteryDetailsPanel
 #Region "Smaller Subs"
 
     ''' <summary>
-    ''' The battery row whose code is the node's tag, Nothing when there is none.
+    ''' The battery row whose id is the node's tag, Nothing when there is none.
     ''' </summary>
     Private Function FindBattery(ByVal Node As TreeNode) As DataRow
         For Each Battery As DataRow In DataStore.Database.Tables(MainFrm.FNBatteries).Rows
-            If DataStore.ConvertToString(Battery(StringLookup.GetString(-508883490))) = DataStore.ConvertToString(Node.Tag) Then
+            If DataStore.ConvertToString(Battery(My.Resources.IdColumn)) = DataStore.ConvertToString(Node.Tag) Then
                 Return Battery
             End If
         Next
@@ -267,13 +267,12 @@ Partial Public Class BatteryDetailsPanel
     End Function
 
     ''' <summary>
-    ''' The events of the battery whose code is the node's tag, in event order. Hidden field names
-    ''' cannot stand in a filter, so the rows are compared one by one.
+    ''' The events of the battery whose id is the node's tag, in event order.
     ''' </summary>
     Private Function FindEvents(ByVal Node As TreeNode) As List(Of DataRow)
         Dim Events As New List(Of DataRow)
         For Each BatteryEvent As DataRow In DataStore.Database.Tables(MainFrm.FNModels).Select(String.Empty, "indEvent")
-            If DataStore.ConvertToString(BatteryEvent(StringLookup.GetString(-508883490))) = DataStore.ConvertToString(Node.Tag) Then
+            If DataStore.ConvertToString(BatteryEvent(My.Resources.IdColumn)) = DataStore.ConvertToString(Node.Tag) Then
                 Events.Add(BatteryEvent)
             End If
         Next

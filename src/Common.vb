@@ -102,7 +102,7 @@ Module DataStore
 
         ui = New DataTable
         ui.TableName = "tblMessages"
-        ui.Columns.Add("MsgID", System.Type.GetType("System.Int32"))
+        ui.Columns.Add("MsgID", System.Type.GetType("System.Int32")).AutoIncrement = True
         ui.Columns.Add("Description", System.Type.GetType("System.String"))
         ui.Columns.Add("Type", System.Type.GetType("System.String"))
         Database.Tables.Add(ui)

@@ -69,7 +69,7 @@ Partial Public Class MainFrm
                 Me.BatteryInfo.Visible = False
                 Me.ModelInfo.Visible = False
             Case Else
-                ' Model nodes get their Tag as BmDataSuffix plus the description in RefreshView.
+                ' Model nodes get their Tag as BmDataSuffix plus the model's MsgID in RefreshView.
                 ' This prefix is the only thing that separates them from battery ids.
                 If e.Node.Tag.ToString.StartsWith(My.Resources.BmDataSuffix) Then
                     Me.ModelInfo.Visible = True
@@ -295,7 +295,7 @@ Partial Public Class MainFrm
         For Each b In DataStore.Database.Tables(FNModelsList).Rows
             NodeYY = New TreeNode
             NodeYY.Text = CStr(b(My.Resources.ModelDescriptionField))
-            NodeYY.Tag = My.Resources.BmDataSuffix & b(My.Resources.ModelDescriptionField)
+            NodeYY.Tag = My.Resources.BmDataSuffix & b("MsgID")
             Select Case b(My.Resources.BatteryTypeField)
                 Case My.Resources.HHBattery
                     NodeYY.ImageIndex = 4

@@ -31,9 +31,31 @@ Public Class AppTests
     ''' Places MainFrm's panels in its right pane, as its ReadConfig does after loading the tables.
     ''' </summary>
     Private Function Panel(ByVal Name As String) As Control
-        Dim Found As Control = CType(GetType(MainFrm).GetProperty(Name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Frm), Control)
+        Dim Found As Control = Part(Name)
         Frm.MainSplitter.Panel2.Controls.Add(Found)
         Return Found
+    End Function
+
+    Private Function Part(ByVal Name As String) As Control
+        Return CType(GetType(MainFrm).GetProperty(Name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Frm), Control)
+    End Function
+
+    ''' <summary>
+    ''' Joins the panels and fills the tree as ReadConfig does after loading the tables, and shows
+    ''' them in a form of the test's own, since MainFrm's own Load is the registration check.
+    ''' </summary>
+    Private Function Arrange() As Form
+        Panel("BatteriesList")
+        With CType(Panel("BatteryInfo"), BatteryDetailsPanel)
+            .Visible = False
+            .SmallImages = Frm.BatteryImages
+            .LargeImages = Frm.AppImages
+            .InitGrid()
+        End With
+        Panel("ModelsList")
+        Panel("ModelInfo")
+        GetType(MainFrm).GetMethod("RefreshView", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Frm, Nothing)
+        Return Host(Frm.MainSplitter)
     End Function
 
     <Test>
@@ -141,8 +163,61 @@ Public Class AppTests
         Dim Rows As DataRow() = DataStore.Database.Tables(MainFrm.TblModels).Select()
         Assert.That(Rows.Select(Function(Row) Row(MainFrm.ModelCol) & "/" & Row(MainFrm.ModelTypeCol)), [Is].EqualTo({"AGM 12V/SMG"}))
         Dim ModelsNode As TreeNode = Frm.BatteryTreeView.Nodes(0).Nodes(3)
-        Assert.That(ModelsNode.Nodes.Cast(Of TreeNode).Select(Function(Node) Node.Tag), [Is].EqualTo({"#AGM 12V"}))
+        ' A model node is tagged with the model's MsgID, which the model list gives each new model.
+        Assert.That(ModelsNode.Nodes.Cast(Of TreeNode).Select(Function(Node) Node.Text & " " & CStr(Node.Tag)), [Is].EqualTo({"AGM 12V #0"}))
         Assert.That(IO.File.ReadAllText(DataStore.FilePath), Does.Contain("AGM 12V"))
+    End Sub
+
+    <Test>
+    Public Sub ChoosingANodeShowsItsCategoryTheModelsAModelOrABattery()
+        AddBattery("SRV-7", My.Resources.ServerBattery)
+        AddBattery("SGL-3", My.Resources.SingleBattery)
+        AddBattery("SRV-8", My.Resources.ServerBattery)
+        DataStore.Database.Tables(MainFrm.TblModels).Rows.Add(Nothing, "41", "E")
+        DataStore.Database.Tables(MainFrm.TblModels).Rows.Add(Nothing, "Gel 6V", "W")
+        Using Frame As Form = Arrange()
+            Dim Root As TreeNode = Frm.BatteryTreeView.Nodes(0)
+            Dim Shown = Function() {"BatteriesList", "BatteryInfo", "ModelsList", "ModelInfo"}.Where(Function(Name) Part(Name).Visible)
+
+            Frm.BatteryTreeView.SelectedNode = Root.Nodes(0)
+            Assert.That(Shown(), [Is].EqualTo({"BatteriesList"}))
+            Assert.That(CType(Part("BatteriesList"), DescriptionGridPanel).Grid.Rows.Cast(Of DataGridViewRow).Select(Function(Row) Row.Cells(My.Resources.IdColumn).Value), _
+                [Is].EqualTo({"SRV-7", "SRV-8"}))
+            Frm.BatteryTreeView.SelectedNode = Root.Nodes(3)
+            Assert.That(Shown(), [Is].EqualTo({"ModelsList"}))
+            Frm.BatteryTreeView.SelectedNode = Root.Nodes(3).Nodes(1)
+            Assert.That(Shown(), [Is].EqualTo({"ModelInfo"}))
+            Dim Model As TimeReportView = CType(Part("ModelInfo"), TimeReportView)
+            Assert.That({Model.DescriptionLabel.Text, Model.TypeLabel.Text}, [Is].EqualTo({"Gel 6V", "NotifT.Warning"}))
+            Assert.That(Frm.ModifyButton.Enabled Or Frm.DeleteItem.Enabled, [Is].False)
+
+            Frm.BatteryTreeView.SelectedNode = Root.Nodes(0).Nodes(0)
+            Assert.That(Shown(), [Is].EqualTo({"BatteryInfo"}))
+            Assert.That(CType(Part("BatteryInfo"), BatteryDetailsPanel).BrandLabel.Text, [Is].EqualTo("Brand SRV-7"))
+            Assert.That({Frm.ModifyButton.Enabled, Frm.ModifyItem.Enabled, Frm.DeleteButton.Enabled, Frm.DeleteItem.Enabled}, [Is].All.True)
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub DeleteRemovesTheBatteryAndItsEventsOnlyWhenConfirmed()
+        AddBattery("SRV-7", My.Resources.ServerBattery)
+        AddBattery("SGL-3", My.Resources.SingleBattery)
+        AddEvent(1, "SRV-7", 100)
+        AddEvent(2, "SGL-3", 200)
+        Using Frame As Form = Arrange()
+            Frm.BatteryTreeView.SelectedNode = Frm.BatteryTreeView.Nodes(0).Nodes(0).Nodes(0)
+            CType(Part("BatteryInfo"), BatteryDetailsPanel).ChargedButton.PerformClick()
+            Dim Ids = Function(Table As String) DataStore.Database.Tables(Table).Rows.Cast(Of DataRow).Select(Function(Row) Row(My.Resources.IdColumn))
+
+            Assert.That(Dismiss(Sub() Frm.DeleteItem.PerformClick(), DialogResult.No), [Is].EqualTo({"Delete the battery SRV-7 and all its events?"}))
+            Assert.That(Ids(MainFrm.FNModels), [Is].EqualTo({"SRV-7", "SGL-3", "SRV-7"}))
+            Dismiss(Sub() Frm.DeleteButton.PerformClick(), DialogResult.Yes)
+            Assert.That(Ids(MainFrm.FNBatteries), [Is].EqualTo({"SGL-3"}))
+            Assert.That(Ids(MainFrm.FNModels), [Is].EqualTo({"SGL-3"}))
+            Assert.That(Frm.BatteryTreeView.Nodes(0).Nodes(0).Nodes.Count, [Is].EqualTo(0))
+            Assert.That(Frm.BatteryTreeView.SelectedNode, [Is].SameAs(Frm.BatteryTreeView.Nodes(0)))
+            Assert.That(IO.File.ReadAllText(DataStore.FilePath), Does.Not.Contain("SRV-7").And.Contain("SGL-3"))
+        End Using
     End Sub
 
 End Class

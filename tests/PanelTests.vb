@@ -105,7 +105,7 @@ Public Class PanelTests
         Details.ChargedButton.PerformClick()
 
         Dim Recorded As DataRow = DataStore.Database.Tables(MainFrm.FNModels).Select("indEvent = 5")(0)
-        Assert.That(Recorded(Field(-508883490)), [Is].EqualTo("S1"))
+        Assert.That(Recorded(My.Resources.IdColumn), [Is].EqualTo("S1"))
         Assert.That(Recorded(Field(-508885946)), [Is].EqualTo(Field(-508883831)))
         Assert.That(Recorded(Field(-508886393)), [Is].EqualTo("1"))
         Assert.That(Recorded(Field(-508886436)), [Is].EqualTo("3723"))

@@ -30,7 +30,7 @@ Public Module Support
 
     ''' <summary>
     ''' Replaces DataStore.Database with empty tables: the key row RefreshStore needs, batteries,
-    ''' events, the model list and the hidden model table EventFrm lists.
+    ''' events, the model list, the hidden model table EventFrm lists and the models' time entries.
     ''' </summary>
     Public Sub NewDatabase()
         DataStore.Database = New DataSet
@@ -53,16 +53,26 @@ Public Module Support
         Dim Events As DataTable = DataStore.Database.Tables.Add(MainFrm.FNModels)
         Events.Columns.Add("indEvent", GetType(Integer))
         Events.Columns.Add(Field(-508886453), GetType(Date))
-        For Each Number As Integer In New Integer() {-508883490, -508885946, -508886436, -508886431, -508886445, -508886393, _
+        Events.Columns.Add(My.Resources.IdColumn)
+        For Each Number As Integer In New Integer() {-508885946, -508886436, -508886431, -508886445, -508886393, _
                 -508886373, -508886360, -508886346, -508886305, -508886290, -508886413}
             Events.Columns.Add(Field(Number))
         Next
 
         Dim Models As DataTable = DataStore.Database.Tables.Add(MainFrm.TblModels)
-        Models.Columns.Add("MsgID", GetType(Integer))
+        Models.Columns.Add("MsgID", GetType(Integer)).AutoIncrement = True
         Models.Columns.Add(MainFrm.ModelCol)
         Models.Columns.Add(MainFrm.ModelTypeCol)
         DataStore.Database.Tables.Add(Field(-508887005)).Columns.Add(Field(-508886746))
+
+        Dim Entries As DataTable = DataStore.Database.Tables.Add("tblNotInCOllMDG_DCS")
+        For Each Name As String In {"MsgID", "StageNo", "LinkMasterID", "LinkLevel", "ProcTime"}
+            Entries.Columns.Add(Name, GetType(Integer))
+        Next
+        Entries.Columns.Add("TimeInsert", GetType(Date))
+        For Each Name As String In {"FirstLine", "OKRequest", "UserOrProc", "LinkName", "LinkSum", "LinkType", "LinkInfo"}
+            Entries.Columns.Add(Name)
+        Next
     End Sub
 
     Public Sub AddBattery(ByVal Code As String, ByVal Type As String, Optional ByVal Status As String = "")
@@ -70,6 +80,7 @@ Public Module Support
         Battery(Field(-508883490)) = Code
         Battery(My.Resources.IdColumn) = Code
         Battery(My.Resources.BatteryTypeField) = Type
+        Battery(My.Resources.StateField) = My.Resources.GreenStateValue
         Battery(Field(-508883790)) = "Brand " & Code
         Battery(Field(-508883857)) = Status
         DataStore.Database.Tables(MainFrm.FNBatteries).Rows.Add(Battery)
@@ -80,7 +91,7 @@ Public Module Support
         Dim NewEvent As DataRow = DataStore.Database.Tables(MainFrm.FNModels).NewRow
         NewEvent("indEvent") = Id
         NewEvent(Field(-508886453)) = New Date(2026, 1, Id)
-        NewEvent(Field(-508883490)) = Code
+        NewEvent(My.Resources.IdColumn) = Code
         NewEvent(Field(-508885946)) = Field(-508883869)
         NewEvent(Field(-508886436)) = If(RunTime, DBNull.Value)
         NewEvent(Field(-508886445)) = If(Model, DBNull.Value)

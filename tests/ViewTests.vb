@@ -29,14 +29,7 @@ Public Class ViewTests
 
     <Test>
     Public Sub TimeReportViewAddsEachLinkedOpenEntryDividedByItsStages()
-        Dim Entries As DataTable = DataStore.Database.Tables.Add("tblNotInCOllMDG_DCS")
-        For Each Name As String In {"MsgID", "StageNo", "LinkMasterID", "LinkLevel", "ProcTime"}
-            Entries.Columns.Add(Name, GetType(Integer))
-        Next
-        Entries.Columns.Add("TimeInsert", GetType(Date))
-        For Each Name As String In {"FirstLine", "OKRequest", "UserOrProc", "LinkName", "LinkSum", "LinkType", "LinkInfo"}
-            Entries.Columns.Add(Name)
-        Next
+        Dim Entries As DataTable = DataStore.Database.Tables("tblNotInCOllMDG_DCS")
         ' MsgID, StageNo, LinkMasterID, ProcTime, OKRequest: the open entries linked to message 5 add
         ' 600 / 3 and 3725 / 1; a closed one, another message's and one without a time add nothing.
         For Each Entry As Object() In {New Object() {1, 3, 5, 600, "F"}, New Object() {5, 1, 5, 3725, "F"}, _
