@@ -209,9 +209,10 @@ Partial Public Class BatteryDetailsPanel
         Events.AcceptChanges()
         DataStore.RefreshStore()
 
-        ' Kept for Paste; the note goes last, so a "#" in it survives the split.
+        ' Kept for Paste; the note goes last, so a "#" in it survives the split, and the model's
+        ' name is kept escaped, so a "#" in it moves no field.
         DataStore.StoredText = String.Join("#", New String() {CStr(EventDateBox.Value), TemperatureBox.Text, _
-            CStr(RunTimeBox.GetTotalSeconds()), ModelBox.Text, VoltageBox.Text, ChargingBox.Text, SuppliedBox.Text, _
+            CStr(RunTimeBox.GetTotalSeconds()), Uri.EscapeDataString(ModelBox.Text), VoltageBox.Text, ChargingBox.Text, SuppliedBox.Text, _
             ResistanceBox.Text, NoteBox.Text})
         PasteButton.Enabled = True
 
@@ -225,7 +226,7 @@ Partial Public Class BatteryDetailsPanel
             EventDateBox.Value = CDate(Fields(0))
             TemperatureBox.Text = Fields(1)
             RunTimeBox.SetTotalSeconds(CInt(Fields(2)))
-            ModelBox.SelectedIndex = ModelBox.FindStringExact(Fields(3))
+            ModelBox.SelectedIndex = ModelBox.FindStringExact(Uri.UnescapeDataString(Fields(3)))
             VoltageBox.Text = Fields(4)
             ChargingBox.Text = Fields(5)
             SuppliedBox.Text = Fields(6)

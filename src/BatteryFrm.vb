@@ -112,9 +112,10 @@ Public Class BatteryFrm
         DataStore.RefreshStore()
 
         ' The field order must match the indexes read in PasteSuper (0 brand through 10 status),
-        ' and PasteSuper splits on "#"c, so this joiner and that character have to agree. The code
-        ' is not stored, so a paste never fills CodeBox.
-        DataStore.StoredValue = BrandBox.Text & StringLookup.GetString(-508883447) & _
+        ' and PasteSuper splits on "#"c, so this joiner and that character have to agree. Brand and
+        ' price are typed freely, so they are kept escaped and a "#" in them cannot shift the
+        ' fields. The code is not stored, so a paste never fills CodeBox.
+        DataStore.StoredValue = Uri.EscapeDataString(BrandBox.Text) & StringLookup.GetString(-508883447) & _
         CType(TypeBox.SelectedItem, ComboItem).GetId & StringLookup.GetString(-508883447) & _
         CapacityBox.Text & StringLookup.GetString(-508883447) & _
         DischargeBox.Text & StringLookup.GetString(-508883447) & _
@@ -123,7 +124,7 @@ Public Class BatteryFrm
         CType(DestinationBox.SelectedItem, ComboItem).GetId & StringLookup.GetString(-508883447) & _
         CyclesBox.Text & StringLookup.GetString(-508883447) & _
         PurchaseBox.Value & StringLookup.GetString(-508883447) & _
-        PriceBox.Text & StringLookup.GetString(-508883447) & _
+        Uri.EscapeDataString(PriceBox.Text) & StringLookup.GetString(-508883447) & _
         CType(StatusBox.SelectedItem, ComboItem).GetId
 
         Return True
@@ -177,14 +178,15 @@ Public Class BatteryFrm
                 UpdateButton.Text = DataStore.Identity(StringLookup.GetString(-508881613))
                 Dim CurrentBatt() As DataRow = DataStore.Database.Tables(StringLookup.GetString(-508883511)).Select(StringLookup.GetString(-508885774) & CurrentCode & StringLookup.GetString(-508886269))
                 CodeBox.Text = CurrentBatt(0)(StringLookup.GetString(-508883490))
-                Dim BrandIndex As Integer = BrandBox.FindString(CurrentBatt(0)(StringLookup.GetString(-508883790)))
+                Dim BrandIndex As Integer = BrandBox.Items.IndexOf(CurrentBatt(0)(StringLookup.GetString(-508883790)))
 
-                ' A stored brand not in the fixed list is added so the saved value still shows.
+                ' A stored brand not in the fixed list, spelled exactly, is added so the saved value
+                ' still shows.
                 If BrandIndex <> -1 Then
                     BrandBox.SelectedIndex = BrandIndex
                 Else
                     BrandBox.Items.Add(CurrentBatt(0)(StringLookup.GetString(-508883790)))
-                    BrandBox.SelectedIndex = BrandBox.FindString(CurrentBatt(0)(StringLookup.GetString(-508883790)))
+                    BrandBox.SelectedIndex = BrandBox.Items.IndexOf(CurrentBatt(0)(StringLookup.GetString(-508883790)))
                 End If
 
                 TypeBox.SelectItemByText(CurrentBatt(0)(StringLookup.GetString(-508883770)))
@@ -207,7 +209,7 @@ Public Class BatteryFrm
     Private Sub PasteSuper(ByVal e As Object, ByVal EA As EventArgs) Handles PasteButton.Click
         If DataStore.StoredValue <> String.Empty Then
 
-            BrandBox.Text = DataStore.StoredValue.Split("#"c)(0)
+            BrandBox.Text = Uri.UnescapeDataString(DataStore.StoredValue.Split("#"c)(0))
             TypeBox.SelectItemByText(DataStore.StoredValue.Split("#"c)(1))
             CapacityBox.Text = DataStore.StoredValue.Split("#"c)(2)
             DischargeBox.Text = DataStore.StoredValue.Split("#"c)(3)
@@ -216,7 +218,7 @@ Public Class BatteryFrm
             DestinationBox.SelectItemByText(DataStore.StoredValue.Split("#"c)(6))
             CyclesBox.Text = DataStore.StoredValue.Split("#"c)(7)
             PurchaseBox.Value = DataStore.StoredValue.Split("#"c)(8)
-            PriceBox.Text = DataStore.StoredValue.Split("#"c)(9)
+            PriceBox.Text = Uri.UnescapeDataString(DataStore.StoredValue.Split("#"c)(9))
             StatusBox.SelectItemByText(DataStore.StoredValue.Split("#"c)(10))
             CodeBox.Focus()
 

@@ -120,9 +120,12 @@ Public NotInheritable Class ChartControl
                         segment(1).Y = CSng((zero.Y - ((h * (segment(1).Y - thisColection.MinY)) / (thisColection.MaxY - thisColection.MinY))))
                         graphicHandler.DrawLine(pdata, segment(0).X, segment(0).Y, segment(1).X, segment(1).Y)
                     Next
+                    pdata.Dispose()
                 Next
             End If
+            cb.Dispose()
         Next
+        familie.Dispose()
     End Sub
 
     Private Sub DrawLegend(ByRef graphicHandler As Graphics)
@@ -142,7 +145,10 @@ Public NotInheritable Class ChartControl
             Dim pincel As New SolidBrush(Me._colections.Item(i).Color)
             graphicHandler.DrawString(legendText, DirectCast(familie, Font), pincel, 30.0!, top)
             top = top + 20
+            linePen.Dispose()
+            pincel.Dispose()
         Next
+        familie.Dispose()
 
     End Sub
     Private Sub Graph(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles GraphPanel.Paint

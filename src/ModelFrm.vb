@@ -26,9 +26,9 @@ Public Class ModelFrm
     End Sub
 
     Private Sub AddButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddButton.Click
-        ' Names containing a single quote or starting with a dash are refused before anything is
-        ' stored.
-        If Me.DescriptionBox.Text.Contains("'") Or Me.DescriptionBox.Text.StartsWith("-") Then
+        ' Empty names, and names containing a single quote or starting with a dash, are refused
+        ' before anything is stored.
+        If Me.DescriptionBox.Text = String.Empty Or Me.DescriptionBox.Text.Contains("'") Or Me.DescriptionBox.Text.StartsWith("-") Then
             MsgBox(DataStore.Identity(MainFrm.ChgInvalidInput), MsgBoxStyle.Exclamation, Me.Text)
             Me.DescriptionBox.Focus()
             Exit Sub

@@ -67,9 +67,9 @@ Public Class TimeReportView
                 lngRuntime -= IntHours * 3600
                 IntMinutes = lngRuntime \ 60
                 IntSeconds = lngRuntime - (IntMinutes * 60)
-                oRow("Runtime") = IntHours.ToString & "Header.Hours" & _
-                                  IntMinutes.ToString & "Time.mm" & _
-                                  IntSeconds.ToString("00") & "Time.ss"
+                oRow("Runtime") = IntHours.ToString & DataStore.Identity("Header.Hours") & _
+                                  IntMinutes.ToString & DataStore.Identity("Time.mm") & _
+                                  IntSeconds.ToString("00") & DataStore.Identity("Time.ss")
                 If oRow("LinkMasterID") IsNot System.DBNull.Value Then
                     If oRow("LinkMasterID") = MsgID Then
                         ' Each linked entry adds its ProcTime divided by StageNo, rounded to whole
@@ -87,9 +87,9 @@ Public Class TimeReportView
         IntTotalRuntimeSeconds -= IntHours * 3600
         IntMinutes = IntTotalRuntimeSeconds \ 60
         IntSeconds = IntTotalRuntimeSeconds - (IntMinutes * 60)
-        RuntimeLabel.Text = IntHours.ToString & "Header.Hours" & _
-                            IntMinutes.ToString & "Time.mm" & _
-                            IntSeconds.ToString("00") & "Time.ss"
+        RuntimeLabel.Text = IntHours.ToString & DataStore.Identity("Header.Hours") & _
+                            IntMinutes.ToString & DataStore.Identity("Time.mm") & _
+                            IntSeconds.ToString("00") & DataStore.Identity("Time.ss")
 
         ' Only open user entries of this message, sorted ascending by TimeInsert.
         Dim oDV As DataView = New DataView(oTable, "MsgID = " & MsgID & " AND UserOrProc = 'U' AND OKRequest = 'F' ", _
@@ -111,7 +111,7 @@ Public Class TimeReportView
         Grid.Columns("OKRequest").Visible = False
         Grid.Columns("ProcTime").Visible = False
         Grid.Columns("UserOrProc").Visible = False
-        Grid.Columns("LinkMasterID").Visible = False
+        Grid.Columns("LinkMasterID").Visible = True
         Grid.Columns("LinkName").Visible = False
         Grid.Columns("LinkSum").Visible = False
         Grid.Columns("LinkType").Visible = False

@@ -166,11 +166,13 @@ Public Class PanelTests
 
     <Test>
     Public Sub PasteFillsTheInputsOfTheLastRecordedEvent()
+        ' A "#" in the model's name, the text that joins the kept inputs, moves no other input.
+        DataStore.Database.Tables(MainFrm.TblModels).Rows.Add(2, "Gel #6", "DCS")
         ShowBattery("S1")
         Details.EventDateBox.Value = New Date(2026, 3, 4, 5, 6, 0)
         Details.TemperatureBox.Text = "-3"
         Details.RunTimeBox.SetTotalSeconds(90)
-        Details.ModelBox.SelectedIndex = 1
+        Details.ModelBox.SelectedIndex = 2
         Details.ResistanceBox.Text = "4"
         Details.NoteBox.Text = "cold #2"
         Assert.That(Details.PasteButton.Enabled, [Is].False)
@@ -185,7 +187,7 @@ Public Class PanelTests
         Details.PasteButton.PerformClick()
         Assert.That({CStr(Details.EventDateBox.Value), Details.TemperatureBox.Text, CStr(Details.RunTimeBox.GetTotalSeconds()), _
                      Details.ModelBox.Text, Details.ResistanceBox.Text, Details.NoteBox.Text}, _
-            [Is].EqualTo({CStr(New Date(2026, 3, 4, 5, 6, 0)), "-3", "90", "AGM 12V", "4", "cold #2"}))
+            [Is].EqualTo({CStr(New Date(2026, 3, 4, 5, 6, 0)), "-3", "90", "Gel #6", "4", "cold #2"}))
     End Sub
 
     <Test>
@@ -201,7 +203,7 @@ Public Class PanelTests
 
     <Test>
     Public Sub AnEventEditedInEventFrmComesBackChanged()
-        AddEvent(1, "S1", 100)
+        AddEvent(1, "S1", 100, Series:="3")
         ShowBattery("S1")
         Dismiss(Sub() Raise(Details.Grid, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, 0)), OnShown:=Sub(Shown)
                                                                                                                Dim Edit As EventFrm = CType(Shown, EventFrm)
@@ -209,6 +211,9 @@ Public Class PanelTests
                                                                                                                Edit.UpdateButton.PerformClick()
                                                                                                            End Sub)
         Assert.That(Listed(Details.Grid, Field(-508886290)), [Is].EqualTo({"checked"}))
+        ' The stored type and series are chosen by their ids and written back unchanged.
+        Assert.That(Listed(Details.Grid, Field(-508885946)), [Is].EqualTo({Field(-508883869)}))
+        Assert.That(Listed(Details.Grid, Field(-508886393)), [Is].EqualTo({"3"}))
         Assert.That(Refreshed, [Is].EqualTo(1))
     End Sub
 
