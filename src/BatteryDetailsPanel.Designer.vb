@@ -177,7 +177,7 @@ Partial Class BatteryDetailsPanel
         Me.DescrLabel1.BackColor = System.Drawing.Color.Brown
         Me.DescrLabel1.Font = New System.Drawing.Font("Verdana", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DescrLabel1.ForeColor = System.Drawing.Color.White
-        Me.DescrLabel1.Image = ImageResources.BitmapItem11()
+        Me.DescrLabel1.Image = ImageResources.imgRefreshBlue()
         Me.DescrLabel1.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.DescrLabel1.Location = New System.Drawing.Point(0, 0)
         Me.DescrLabel1.Name = "DescrLabel1"
@@ -546,7 +546,7 @@ Partial Class BatteryDetailsPanel
         '
         'PictureBox1
         '
-        Me.PictureBox1.Image = ImageResources.BitmapItem11()
+        Me.PictureBox1.Image = ImageResources.imgRefreshBlue()
         Me.PictureBox1.Location = New System.Drawing.Point(10, 168)
         Me.PictureBox1.Name = "PictureBox1"
         Me.PictureBox1.Size = New System.Drawing.Size(16, 16)
@@ -556,7 +556,7 @@ Partial Class BatteryDetailsPanel
         '
         'DischargeButton
         '
-        Me.DischargeButton.Image = ImageResources.BitmapItem05()
+        Me.DischargeButton.Image = ImageResources.imgBrightnessBlue()
         Me.DischargeButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.DischargeButton.Location = New System.Drawing.Point(100, 163)
         Me.DischargeButton.Name = "DischargeButton"
@@ -567,7 +567,7 @@ Partial Class BatteryDetailsPanel
         '
         'StorageButton
         '
-        Me.StorageButton.Image = ImageResources.BitmapItem09()
+        Me.StorageButton.Image = ImageResources.imgGammaBlue()
         Me.StorageButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.StorageButton.Location = New System.Drawing.Point(206, 163)
         Me.StorageButton.Name = "StorageButton"
@@ -578,7 +578,7 @@ Partial Class BatteryDetailsPanel
         '
         'ChargedButton
         '
-        Me.ChargedButton.Image = ImageResources.BitmapItem06()
+        Me.ChargedButton.Image = ImageResources.imgContrast()
         Me.ChargedButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.ChargedButton.Location = New System.Drawing.Point(312, 163)
         Me.ChargedButton.Name = "ChargedButton"
@@ -589,7 +589,7 @@ Partial Class BatteryDetailsPanel
         '
         'PasteButton
         '
-        Me.PasteButton.Image = ImageResources.BitmapItem21()
+        Me.PasteButton.Image = ImageResources.reduc_animation_btn_checked()
         Me.PasteButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.PasteButton.Location = New System.Drawing.Point(490, 163)
         Me.PasteButton.Name = "PasteButton"
@@ -605,7 +605,7 @@ Partial Class BatteryDetailsPanel
         Me.DescrLabel2.BackColor = System.Drawing.Color.DodgerBlue
         Me.DescrLabel2.Font = New System.Drawing.Font("Verdana", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DescrLabel2.ForeColor = System.Drawing.Color.White
-        Me.DescrLabel2.Image = ImageResources.BitmapItem19()
+        Me.DescrLabel2.Image = ImageResources.medi_btn_checked()
         Me.DescrLabel2.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.DescrLabel2.Location = New System.Drawing.Point(0, 0)
         Me.DescrLabel2.Name = "DescrLabel2"

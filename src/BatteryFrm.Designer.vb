@@ -221,7 +221,7 @@ Partial Class BatteryFrm
         '
         'PictureBox10
         '
-        Me.PictureBox10.Image = ImageResources.BitmapItem11
+        Me.PictureBox10.Image = ImageResources.imgRefreshBlue
         Me.PictureBox10.Location = New System.Drawing.Point(174, 178)
         Me.PictureBox10.Name = StringLookup.GetString(-508880368)
         Me.PictureBox10.Size = New System.Drawing.Size(16, 16)
@@ -259,7 +259,7 @@ Partial Class BatteryFrm
         '
         'PictureBox9
         '
-        Me.PictureBox9.Image = ImageResources.BitmapItem11
+        Me.PictureBox9.Image = ImageResources.imgRefreshBlue
         Me.PictureBox9.Location = New System.Drawing.Point(174, 152)
         Me.PictureBox9.Name = StringLookup.GetString(-508880260)
         Me.PictureBox9.Size = New System.Drawing.Size(16, 16)
@@ -287,7 +287,7 @@ Partial Class BatteryFrm
         '
         'PictureBox8
         '
-        Me.PictureBox8.Image = ImageResources.BitmapItem11
+        Me.PictureBox8.Image = ImageResources.imgRefreshBlue
         Me.PictureBox8.Location = New System.Drawing.Point(226, 311)
         Me.PictureBox8.Name = StringLookup.GetString(-508880242)
         Me.PictureBox8.Size = New System.Drawing.Size(16, 16)
@@ -297,7 +297,7 @@ Partial Class BatteryFrm
         '
         'PictureBox7
         '
-        Me.PictureBox7.Image = ImageResources.BitmapItem11
+        Me.PictureBox7.Image = ImageResources.imgRefreshBlue
         Me.PictureBox7.Location = New System.Drawing.Point(226, 258)
         Me.PictureBox7.Name = StringLookup.GetString(-508880232)
         Me.PictureBox7.Size = New System.Drawing.Size(16, 16)
@@ -307,7 +307,7 @@ Partial Class BatteryFrm
         '
         'PictureBox6
         '
-        Me.PictureBox6.Image = ImageResources.BitmapItem11
+        Me.PictureBox6.Image = ImageResources.imgRefreshBlue
         Me.PictureBox6.Location = New System.Drawing.Point(174, 232)
         Me.PictureBox6.Name = StringLookup.GetString(-508880214)
         Me.PictureBox6.Size = New System.Drawing.Size(16, 16)
@@ -317,7 +317,7 @@ Partial Class BatteryFrm
         '
         'PictureBox5
         '
-        Me.PictureBox5.Image = ImageResources.BitmapItem11
+        Me.PictureBox5.Image = ImageResources.imgRefreshBlue
         Me.PictureBox5.Location = New System.Drawing.Point(226, 205)
         Me.PictureBox5.Name = StringLookup.GetString(-508880204)
         Me.PictureBox5.Size = New System.Drawing.Size(16, 16)
@@ -327,7 +327,7 @@ Partial Class BatteryFrm
         '
         'PictureBox4
         '
-        Me.PictureBox4.Image = ImageResources.BitmapItem11
+        Me.PictureBox4.Image = ImageResources.imgRefreshBlue
         Me.PictureBox4.Location = New System.Drawing.Point(174, 126)
         Me.PictureBox4.Name = StringLookup.GetString(-508880186)
         Me.PictureBox4.Size = New System.Drawing.Size(16, 16)
@@ -337,7 +337,7 @@ Partial Class BatteryFrm
         '
         'PictureBox3
         '
-        Me.PictureBox3.Image = ImageResources.BitmapItem11
+        Me.PictureBox3.Image = ImageResources.imgRefreshBlue
         Me.PictureBox3.Location = New System.Drawing.Point(174, 100)
         Me.PictureBox3.Name = StringLookup.GetString(-508880176)
         Me.PictureBox3.Size = New System.Drawing.Size(16, 16)
@@ -347,7 +347,7 @@ Partial Class BatteryFrm
         '
         'PictureBox2
         '
-        Me.PictureBox2.Image = ImageResources.BitmapItem11
+        Me.PictureBox2.Image = ImageResources.imgRefreshBlue
         Me.PictureBox2.Location = New System.Drawing.Point(226, 49)
         Me.PictureBox2.Name = StringLookup.GetString(-508880158)
         Me.PictureBox2.Size = New System.Drawing.Size(16, 16)
@@ -357,7 +357,7 @@ Partial Class BatteryFrm
         '
         'PictureBox1
         '
-        Me.PictureBox1.Image = ImageResources.BitmapItem11
+        Me.PictureBox1.Image = ImageResources.imgRefreshBlue
         Me.PictureBox1.Location = New System.Drawing.Point(174, 20)
         Me.PictureBox1.Name = StringLookup.GetString(-508884687)
         Me.PictureBox1.Size = New System.Drawing.Size(16, 16)
@@ -553,7 +553,7 @@ Partial Class BatteryFrm
         '
         'ExitButton
         '
-        Me.ExitButton.Image = ImageResources.BitmapItem07
+        Me.ExitButton.Image = ImageResources.imgContrastBlue
         Me.ExitButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.ExitButton.Location = New System.Drawing.Point(432, 370)
         Me.ExitButton.Name = StringLookup.GetString(-508879726)
@@ -564,7 +564,7 @@ Partial Class BatteryFrm
         '
         'UpdateButton
         '
-        Me.UpdateButton.Image = ImageResources.BitmapItem20
+        Me.UpdateButton.Image = ImageResources.preset_btn_checked
         Me.UpdateButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.UpdateButton.Location = New System.Drawing.Point(570, 370)
         Me.UpdateButton.Name = StringLookup.GetString(-508881106)
@@ -575,7 +575,7 @@ Partial Class BatteryFrm
         '
         'PasteButton
         '
-        Me.PasteButton.Image = ImageResources.BitmapItem21
+        Me.PasteButton.Image = ImageResources.reduc_animation_btn_checked
         Me.PasteButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.PasteButton.Location = New System.Drawing.Point(12, 370)
         Me.PasteButton.Name = StringLookup.GetString(-508885448)

@@ -31,7 +31,7 @@
         Me.DescrLabel.BackColor = System.Drawing.Color.DarkSeaGreen
         Me.DescrLabel.Font = New System.Drawing.Font("Verdana", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DescrLabel.ForeColor = System.Drawing.Color.White
-        Me.DescrLabel.Image = ImageResources.BitmapItem26()
+        Me.DescrLabel.Image = ImageResources.SmallBrightness()
         Me.DescrLabel.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.DescrLabel.Location = New System.Drawing.Point(0, 0)
         Me.DescrLabel.Name = "DescrLabel"

@@ -202,7 +202,7 @@ Partial Class EventFrm
         '
         'BatteryPictureBox2
         '
-        Me.BatteryPictureBox2.Image = CType(ImageResources.BitmapItem11, System.Drawing.Image)
+        Me.BatteryPictureBox2.Image = ImageResources.imgRefreshBlue
         Me.BatteryPictureBox2.Location = New System.Drawing.Point(193, 74)
         Me.BatteryPictureBox2.Name = "PictureBox1"
         Me.BatteryPictureBox2.Size = New System.Drawing.Size(16, 16)
@@ -250,7 +250,7 @@ Partial Class EventFrm
         '
         'EventPictureBox
         '
-        Me.EventPictureBox.Image = CType(ImageResources.BitmapItem11, System.Drawing.Image)
+        Me.EventPictureBox.Image = ImageResources.imgRefreshBlue
         Me.EventPictureBox.Location = New System.Drawing.Point(270, 47)
         Me.EventPictureBox.Name = "PictureBox2"
         Me.EventPictureBox.Size = New System.Drawing.Size(16, 16)
@@ -371,7 +371,7 @@ Partial Class EventFrm
         '
         'ExitButton
         '
-        Me.ExitButton.Image = CType(ImageResources.BitmapItem07, System.Drawing.Image)
+        Me.ExitButton.Image = ImageResources.imgContrastBlue
         Me.ExitButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.ExitButton.Location = New System.Drawing.Point(12, 345)
         Me.ExitButton.Name = "Label1"
@@ -382,7 +382,7 @@ Partial Class EventFrm
         '
         'UpdateButton
         '
-        Me.UpdateButton.Image = CType(ImageResources.BitmapItem20, System.Drawing.Image)
+        Me.UpdateButton.Image = ImageResources.preset_btn_checked
         Me.UpdateButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.UpdateButton.Location = New System.Drawing.Point(420, 345)
         Me.UpdateButton.Name = "Label2"

@@ -30,142 +30,142 @@ Friend Module ImageResources
         resourceCulture = value
     End Sub
 
-    Friend Function BitmapItem01() As System.Drawing.Bitmap
+    Friend Function btn_0() As System.Drawing.Bitmap
         Dim objectValue As Object = GetResourceManager().GetObject("btn_0", resourceCulture)
         Return CType(objectValue, System.Drawing.Bitmap)
     End Function
 
-    Friend Function BitmapItem02() As System.Drawing.Bitmap
+    Friend Function btnCheck() As System.Drawing.Bitmap
         Dim objectValue As Object = GetResourceManager().GetObject("btnCheck", resourceCulture)
         Return CType(objectValue, System.Drawing.Bitmap)
     End Function
 
-    Friend Function BitmapItem03() As System.Drawing.Bitmap
+    Friend Function btnRemove() As System.Drawing.Bitmap
         Dim objectValue As Object = GetResourceManager().GetObject("btnRemove", resourceCulture)
         Return CType(objectValue, System.Drawing.Bitmap)
     End Function
 
-    Friend Function BitmapItem04() As System.Drawing.Bitmap
+    Friend Function imgBrigt() As System.Drawing.Bitmap
         Dim objectValue As Object = GetResourceManager().GetObject("imgBrigt", resourceCulture)
         Return CType(objectValue, System.Drawing.Bitmap)
     End Function
 
-    Friend Function BitmapItem05() As System.Drawing.Bitmap
+    Friend Function imgBrightnessBlue() As System.Drawing.Bitmap
         Dim objectValue As Object = GetResourceManager().GetObject("imgBrightnessBlue", resourceCulture)
         Return CType(objectValue, System.Drawing.Bitmap)
     End Function
 
-    Friend Function BitmapItem06() As System.Drawing.Bitmap
+    Friend Function imgContrast() As System.Drawing.Bitmap
         Dim objectValue As Object = GetResourceManager().GetObject("imgContrast", resourceCulture)
         Return CType(objectValue, System.Drawing.Bitmap)
     End Function
 
-    Friend Function BitmapItem07() As System.Drawing.Bitmap
+    Friend Function imgContrastBlue() As System.Drawing.Bitmap
         Dim objectValue As Object = GetResourceManager().GetObject("imgContrastBlue", resourceCulture)
         Return CType(objectValue, System.Drawing.Bitmap)
     End Function
 
-    Friend Function BitmapItem08() As System.Drawing.Bitmap
+    Friend Function imgGamma() As System.Drawing.Bitmap
         Dim objectValue As Object = GetResourceManager().GetObject("imgGamma", resourceCulture)
         Return CType(objectValue, System.Drawing.Bitmap)
     End Function
 
-    Friend Function BitmapItem09() As System.Drawing.Bitmap
+    Friend Function imgGammaBlue() As System.Drawing.Bitmap
         Dim objectValue As Object = GetResourceManager().GetObject("imgGammaBlue", resourceCulture)
         Return CType(objectValue, System.Drawing.Bitmap)
     End Function
 
-    Friend Function BitmapItem10() As System.Drawing.Bitmap
+    Friend Function imgRefresh() As System.Drawing.Bitmap
         Dim objectValue As Object = GetResourceManager().GetObject("imgRefresh", resourceCulture)
         Return CType(objectValue, System.Drawing.Bitmap)
     End Function
 
-    Friend Function BitmapItem11() As System.Drawing.Bitmap
+    Friend Function imgRefreshBlue() As System.Drawing.Bitmap
         Dim objectValue As Object = GetResourceManager().GetObject("imgRefreshBlue", resourceCulture)
         Return CType(objectValue, System.Drawing.Bitmap)
     End Function
 
-    Friend Function BitmapItem12() As System.Drawing.Bitmap
+    Friend Function imgRemoveUpdate() As System.Drawing.Bitmap
         Dim objectValue As Object = GetResourceManager().GetObject("imgRemoveUpdate", resourceCulture)
         Return CType(objectValue, System.Drawing.Bitmap)
     End Function
 
-    Friend Function BitmapItem13() As System.Drawing.Bitmap
+    Friend Function imgRGB() As System.Drawing.Bitmap
         Dim objectValue As Object = GetResourceManager().GetObject("imgRGB", resourceCulture)
         Return CType(objectValue, System.Drawing.Bitmap)
     End Function
 
-    Friend Function BitmapItem14() As System.Drawing.Bitmap
+    Friend Function imgRGBBlue() As System.Drawing.Bitmap
         Dim objectValue As Object = GetResourceManager().GetObject("imgRGBBlue", resourceCulture)
         Return CType(objectValue, System.Drawing.Bitmap)
     End Function
 
-    Friend Function BitmapItem15() As System.Drawing.Bitmap
+    Friend Function imgVolte() As System.Drawing.Bitmap
         Dim objectValue As Object = GetResourceManager().GetObject("imgVolte", resourceCulture)
         Return CType(objectValue, System.Drawing.Bitmap)
     End Function
 
-    Friend Function BitmapItem16() As System.Drawing.Bitmap
+    Friend Function imgVolteBlue() As System.Drawing.Bitmap
         Dim objectValue As Object = GetResourceManager().GetObject("imgVolteBlue", resourceCulture)
         Return CType(objectValue, System.Drawing.Bitmap)
     End Function
 
-    Friend Function BitmapItem17() As System.Drawing.Bitmap
+    Friend Function imgWarmth() As System.Drawing.Bitmap
         Dim objectValue As Object = GetResourceManager().GetObject("imgWarmth", resourceCulture)
         Return CType(objectValue, System.Drawing.Bitmap)
     End Function
 
-    Friend Function BitmapItem18() As System.Drawing.Bitmap
+    Friend Function imgWarmthBlue() As System.Drawing.Bitmap
         Dim objectValue As Object = GetResourceManager().GetObject("imgWarmthBlue", resourceCulture)
         Return CType(objectValue, System.Drawing.Bitmap)
     End Function
 
-    Friend Function BitmapItem19() As System.Drawing.Bitmap
+    Friend Function medi_btn_checked() As System.Drawing.Bitmap
         Dim objectValue As Object = GetResourceManager().GetObject("medi_btn_checked", resourceCulture)
         Return CType(objectValue, System.Drawing.Bitmap)
     End Function
 
-    Friend Function BitmapItem20() As System.Drawing.Bitmap
+    Friend Function preset_btn_checked() As System.Drawing.Bitmap
         Dim objectValue As Object = GetResourceManager().GetObject("preset_btn_checked", resourceCulture)
         Return CType(objectValue, System.Drawing.Bitmap)
     End Function
 
-    Friend Function BitmapItem21() As System.Drawing.Bitmap
+    Friend Function reduc_animation_btn_checked() As System.Drawing.Bitmap
         Dim objectValue As Object = GetResourceManager().GetObject("reduc_animation_btn_checked", resourceCulture)
         Return CType(objectValue, System.Drawing.Bitmap)
     End Function
 
-    Friend Function BitmapItem22() As System.Drawing.Bitmap
+    Friend Function reduc_animation_btn_checkedBlue() As System.Drawing.Bitmap
         Dim objectValue As Object = GetResourceManager().GetObject("reduc_animation_btn_checkedBlue", resourceCulture)
         Return CType(objectValue, System.Drawing.Bitmap)
     End Function
 
-    Friend Function BitmapItem23() As System.Drawing.Bitmap
+    Friend Function remove_ad_btn_checked() As System.Drawing.Bitmap
         Dim objectValue As Object = GetResourceManager().GetObject("remove_ad_btn_checked", resourceCulture)
         Return CType(objectValue, System.Drawing.Bitmap)
     End Function
 
-    Friend Function BitmapItem24() As System.Drawing.Bitmap
+    Friend Function remove_ad_btn_checkedBlue() As System.Drawing.Bitmap
         Dim objectValue As Object = GetResourceManager().GetObject("remove_ad_btn_checkedBlue", resourceCulture)
         Return CType(objectValue, System.Drawing.Bitmap)
     End Function
 
-    Friend Function BitmapItem25() As System.Drawing.Bitmap
+    Friend Function small_btn_0() As System.Drawing.Bitmap
         Dim objectValue As Object = GetResourceManager().GetObject("small_btn_0", resourceCulture)
         Return CType(objectValue, System.Drawing.Bitmap)
     End Function
 
-    Friend Function BitmapItem26() As System.Drawing.Bitmap
+    Friend Function SmallBrightness() As System.Drawing.Bitmap
         Dim objectValue As Object = GetResourceManager().GetObject("SmallBrightness", resourceCulture)
         Return CType(objectValue, System.Drawing.Bitmap)
     End Function
 
-    Friend Function BitmapItem27() As System.Drawing.Bitmap
+    Friend Function SmallBrightnessBlue() As System.Drawing.Bitmap
         Dim objectValue As Object = GetResourceManager().GetObject("SmallBrightnessBlue", resourceCulture)
         Return CType(objectValue, System.Drawing.Bitmap)
     End Function
 
-    Friend Function BitmapItem28() As System.Drawing.Bitmap
+    Friend Function SmallContrast() As System.Drawing.Bitmap
         Dim objectValue As Object = GetResourceManager().GetObject("SmallContrast", resourceCulture)
         Return CType(objectValue, System.Drawing.Bitmap)
     End Function

@@ -34,7 +34,7 @@ Partial Class ItemListView
 		Me.DescrLabel.BackColor = System.Drawing.Color.DodgerBlue
 		Me.DescrLabel.Font = New System.Drawing.Font("Verdana", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.DescrLabel.ForeColor = System.Drawing.Color.White
-		Me.DescrLabel.Image = ImageResources.BitmapItem12()
+		Me.DescrLabel.Image = ImageResources.imgRemoveUpdate()
 		Me.DescrLabel.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
 		Me.DescrLabel.Location = New System.Drawing.Point(0, 0)
 		Me.DescrLabel.Name = "DescrLabel"

@@ -76,7 +76,7 @@ Partial Class MainFrm
         'NewButton
         '
         Me.NewButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.NewButton.Image = CType(ImageResources.BitmapItem18, System.Drawing.Image)
+        Me.NewButton.Image = ImageResources.imgWarmthBlue
         Me.NewButton.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.NewButton.Name = "NewButton"
         Me.NewButton.Size = New System.Drawing.Size(52, 52)
@@ -85,7 +85,7 @@ Partial Class MainFrm
         'ModifyButton
         '
         Me.ModifyButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.ModifyButton.Image = CType(ImageResources.BitmapItem15, System.Drawing.Image)
+        Me.ModifyButton.Image = ImageResources.imgVolte
         Me.ModifyButton.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ModifyButton.Name = "ModifyButton"
         Me.ModifyButton.Size = New System.Drawing.Size(52, 52)
@@ -94,7 +94,7 @@ Partial Class MainFrm
         'DeleteButton
         '
         Me.DeleteButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.DeleteButton.Image = CType(ImageResources.BitmapItem27, System.Drawing.Image)
+        Me.DeleteButton.Image = ImageResources.SmallBrightnessBlue
         Me.DeleteButton.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.DeleteButton.Name = "DeleteButton"
         Me.DeleteButton.Size = New System.Drawing.Size(52, 52)
@@ -108,7 +108,7 @@ Partial Class MainFrm
         'ModelButton
         '
         Me.ModelButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.ModelButton.Image = CType(ImageResources.BitmapItem13, System.Drawing.Image)
+        Me.ModelButton.Image = ImageResources.imgRGB
         Me.ModelButton.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ModelButton.Name = "ModelButton"
         Me.ModelButton.Size = New System.Drawing.Size(52, 52)
@@ -117,7 +117,7 @@ Partial Class MainFrm
         'PrintButton
         '
         Me.PrintButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.PrintButton.Image = CType(ImageResources.BitmapItem23, System.Drawing.Image)
+        Me.PrintButton.Image = ImageResources.remove_ad_btn_checked
         Me.PrintButton.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.PrintButton.Name = "PrintButton"
         Me.PrintButton.Size = New System.Drawing.Size(52, 52)
@@ -131,7 +131,7 @@ Partial Class MainFrm
         'AboutButton
         '
         Me.AboutButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.AboutButton.Image = CType(ImageResources.BitmapItem02, System.Drawing.Image)
+        Me.AboutButton.Image = ImageResources.btnCheck
         Me.AboutButton.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.AboutButton.Name = "AboutButton"
         Me.AboutButton.Size = New System.Drawing.Size(52, 52)
@@ -140,7 +140,7 @@ Partial Class MainFrm
         'RegisterButton
         '
         Me.RegisterButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.RegisterButton.Image = CType(ImageResources.BitmapItem17, System.Drawing.Image)
+        Me.RegisterButton.Image = ImageResources.imgWarmth
         Me.RegisterButton.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.RegisterButton.Name = "RegisterButton"
         Me.RegisterButton.Size = New System.Drawing.Size(52, 52)
@@ -168,7 +168,7 @@ Partial Class MainFrm
         Me.DescrLabel.BackColor = System.Drawing.Color.DarkSeaGreen
         Me.DescrLabel.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DescrLabel.ForeColor = System.Drawing.Color.White
-        Me.DescrLabel.Image = CType(ImageResources.BitmapItem26, System.Drawing.Image)
+        Me.DescrLabel.Image = ImageResources.SmallBrightness
         Me.DescrLabel.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.DescrLabel.Location = New System.Drawing.Point(0, 1)
         Me.DescrLabel.Name = "DescrLabel"
@@ -239,7 +239,7 @@ Partial Class MainFrm
         '
         'ExitItem
         '
-        Me.ExitItem.Image = CType(ImageResources.BitmapItem07, System.Drawing.Image)
+        Me.ExitItem.Image = ImageResources.imgContrastBlue
         Me.ExitItem.Name = "ExitItem"
         Me.ExitItem.Size = New System.Drawing.Size(103, 22)
         Me.ExitItem.Text = "Exit"
@@ -253,21 +253,21 @@ Partial Class MainFrm
         '
         'NewItem
         '
-        Me.NewItem.Image = CType(ImageResources.BitmapItem01, System.Drawing.Image)
+        Me.NewItem.Image = ImageResources.btn_0
         Me.NewItem.Name = "NewItem"
         Me.NewItem.Size = New System.Drawing.Size(156, 22)
         Me.NewItem.Text = "New"
         '
         'ModifyItem
         '
-        Me.ModifyItem.Image = CType(ImageResources.BitmapItem16, System.Drawing.Image)
+        Me.ModifyItem.Image = ImageResources.imgVolteBlue
         Me.ModifyItem.Name = "ModifyItem"
         Me.ModifyItem.Size = New System.Drawing.Size(156, 22)
         Me.ModifyItem.Text = "Modify"
         '
         'DeleteItem
         '
-        Me.DeleteItem.Image = CType(ImageResources.BitmapItem28, System.Drawing.Image)
+        Me.DeleteItem.Image = ImageResources.SmallContrast
         Me.DeleteItem.Name = "DeleteItem"
         Me.DeleteItem.Size = New System.Drawing.Size(156, 22)
         Me.DeleteItem.Text = "Delete"
@@ -279,14 +279,14 @@ Partial Class MainFrm
         '
         'ModelItem
         '
-        Me.ModelItem.Image = CType(ImageResources.BitmapItem14, System.Drawing.Image)
+        Me.ModelItem.Image = ImageResources.imgRGBBlue
         Me.ModelItem.Name = "ModelItem"
         Me.ModelItem.Size = New System.Drawing.Size(156, 22)
         Me.ModelItem.Text = "Models"
         '
         'PrintItem
         '
-        Me.PrintItem.Image = CType(ImageResources.BitmapItem22, System.Drawing.Image)
+        Me.PrintItem.Image = ImageResources.reduc_animation_btn_checkedBlue
         Me.PrintItem.Name = "PrintItem"
         Me.PrintItem.Size = New System.Drawing.Size(156, 22)
         Me.PrintItem.Text = "Print"
@@ -300,14 +300,14 @@ Partial Class MainFrm
         '
         'BackupItem
         '
-        Me.BackupItem.Image = CType(ImageResources.BitmapItem03, System.Drawing.Image)
+        Me.BackupItem.Image = ImageResources.btnRemove
         Me.BackupItem.Name = "BackupItem"
         Me.BackupItem.Size = New System.Drawing.Size(123, 22)
         Me.BackupItem.Text = "Backup"
         '
         'RestoreItem
         '
-        Me.RestoreItem.Image = CType(ImageResources.BitmapItem25, System.Drawing.Image)
+        Me.RestoreItem.Image = ImageResources.small_btn_0
         Me.RestoreItem.Name = "RestoreItem"
         Me.RestoreItem.Size = New System.Drawing.Size(123, 22)
         Me.RestoreItem.Text = "Restore"
@@ -321,21 +321,21 @@ Partial Class MainFrm
         '
         'HelpItem
         '
-        Me.HelpItem.Image = CType(ImageResources.BitmapItem10, System.Drawing.Image)
+        Me.HelpItem.Image = ImageResources.imgRefresh
         Me.HelpItem.Name = "HelpItem"
         Me.HelpItem.Size = New System.Drawing.Size(125, 22)
         Me.HelpItem.Text = "Contents"
         '
         'AboutItem
         '
-        Me.AboutItem.Image = CType(ImageResources.BitmapItem11, System.Drawing.Image)
+        Me.AboutItem.Image = ImageResources.imgRefreshBlue
         Me.AboutItem.Name = "AboutItem"
         Me.AboutItem.Size = New System.Drawing.Size(125, 22)
         Me.AboutItem.Text = "About"
         '
         'RegisterItem
         '
-        Me.RegisterItem.Image = CType(ImageResources.BitmapItem24, System.Drawing.Image)
+        Me.RegisterItem.Image = ImageResources.remove_ad_btn_checkedBlue
         Me.RegisterItem.Name = "RegisterItem"
         Me.RegisterItem.Size = New System.Drawing.Size(125, 22)
         Me.RegisterItem.Text = "Register"

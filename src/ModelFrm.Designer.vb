@@ -71,7 +71,7 @@ Partial Class ModelFrm
         '
         'RemoveButton
         '
-        Me.RemoveButton.Image = ImageResources.BitmapItem08
+        Me.RemoveButton.Image = ImageResources.imgGamma
         Me.RemoveButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.RemoveButton.Location = New System.Drawing.Point(245, 63)
         Me.RemoveButton.Name = "RemoveButton"
@@ -90,7 +90,7 @@ Partial Class ModelFrm
         '
         'AddButton
         '
-        Me.AddButton.Image = ImageResources.BitmapItem20
+        Me.AddButton.Image = ImageResources.preset_btn_checked
         Me.AddButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.AddButton.Location = New System.Drawing.Point(245, 34)
         Me.AddButton.Name = "AddButton"
@@ -117,7 +117,7 @@ Partial Class ModelFrm
         '
         'ExitButton
         '
-        Me.ExitButton.Image = ImageResources.BitmapItem07
+        Me.ExitButton.Image = ImageResources.imgContrastBlue
         Me.ExitButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.ExitButton.Location = New System.Drawing.Point(257, 204)
         Me.ExitButton.Name = "ExitButton"

@@ -41,7 +41,7 @@ Partial Class TimeReportView
 		Me.DescrLabel2.BackColor = System.Drawing.Color.DodgerBlue
 		Me.DescrLabel2.Font = New System.Drawing.Font("Verdana", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.DescrLabel2.ForeColor = System.Drawing.Color.White
-		Me.DescrLabel2.Image = ImageResources.BitmapItem19()
+		Me.DescrLabel2.Image = ImageResources.medi_btn_checked()
 		Me.DescrLabel2.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
 		Me.DescrLabel2.Location = New System.Drawing.Point(0, 82)
 		Me.DescrLabel2.Name = "DescrLabel2"
@@ -57,7 +57,7 @@ Partial Class TimeReportView
 		Me.DescrLabel1.BackColor = System.Drawing.Color.Brown
 		Me.DescrLabel1.Font = New System.Drawing.Font("Verdana", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.DescrLabel1.ForeColor = System.Drawing.Color.White
-		Me.DescrLabel1.Image = ImageResources.BitmapItem11()
+		Me.DescrLabel1.Image = ImageResources.imgRefreshBlue()
 		Me.DescrLabel1.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
 		Me.DescrLabel1.Location = New System.Drawing.Point(0, 0)
 		Me.DescrLabel1.Name = "DescrLabel1"
