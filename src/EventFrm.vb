@@ -54,13 +54,13 @@ Public Class EventFrm
         '
         Me.m_drEvent = DataStore.Database.Tables(StringLookup.GetString(-508885808)).Select(sel)(0)
 
-        '  Add list items to eventTypeBox
+        '  Add list items to EventComboBox
         '
         Me.EventComboBox.Items.Add(New ComboItem(StringLookup.GetString(-508883845), StringLookup.GetString(-508883869)))
         Me.EventComboBox.Items.Add(New ComboItem(StringLookup.GetString(-508883839), StringLookup.GetString(-508883831)))
         Me.EventComboBox.Items.Add(New ComboItem(StringLookup.GetString(-508883800), StringLookup.GetString(-508883824)))
 
-        '  Add list items to batteryBox
+        '  Add list items to ModelComboBox
         '
         Me.ModelComboBox.Items.Add(String.Empty)
 
@@ -81,11 +81,11 @@ Public Class EventFrm
         Me.EventDatePicker.Value = CDate(Me.m_drEvent(StringLookup.GetString(-508886453)))
         Me.EventComboBox.SelectItemByText(CStr(m_drEvent(StringLookup.GetString(-508885946))))
 
-        If Not (Me.m_drEvent(StringLookup.GetString(-508886436)) Is System.DBNull.Value) Then Me.RunTimeMaskBox2.SetTotalSeconds(CInt(Me.m_drEvent(StringLookup.GetString(-508886436))))
-        Me.TemperatureTextBox2.Text = DataStore.ConvertToString(Me.m_drEvent(StringLookup.GetString(-508886431)))
+        If Not (Me.m_drEvent(StringLookup.GetString(-508886436)) Is System.DBNull.Value) Then Me.RunTimeBox.SetTotalSeconds(CInt(Me.m_drEvent(StringLookup.GetString(-508886436))))
+        Me.TemperatureTextBox.Text = DataStore.ConvertToString(Me.m_drEvent(StringLookup.GetString(-508886431)))
         If Not (Me.m_drEvent(StringLookup.GetString(-508886445)) Is System.DBNull.Value) Then Me.ModelComboBox.SelectedIndex = Me.ModelComboBox.FindStringExact(CStr(Me.m_drEvent(StringLookup.GetString(-508886445))))
 
-        If Not (Me.m_drEvent(StringLookup.GetString(-508886393)) Is System.DBNull.Value) Then Me.SeriesComboBox2.SelectItemByText(CStr(Me.m_drEvent(StringLookup.GetString(-508886393))))
+        If Not (Me.m_drEvent(StringLookup.GetString(-508886393)) Is System.DBNull.Value) Then Me.SeriesBox.SelectItemByText(CStr(Me.m_drEvent(StringLookup.GetString(-508886393))))
 
         Me.VoltageTextBox.Text = DataStore.ConvertToString(Me.m_drEvent(StringLookup.GetString(-508886373)))
         Me.ChargingTextBox.Text = DataStore.ConvertToString(Me.m_drEvent(StringLookup.GetString(-508886360)))
@@ -95,7 +95,7 @@ Public Class EventFrm
 
         '  Load information about the number of cycles
         '
-        Me.CyclesLabel2.Text = DataStore.ConvertToString(Me.m_drEvent(StringLookup.GetString(-508886413)))
+        Me.CyclesLabel.Text = DataStore.ConvertToString(Me.m_drEvent(StringLookup.GetString(-508886413)))
         Me.CyclesGroupBox.Visible = (Me.m_drEvent(StringLookup.GetString(-508885946)) = StringLookup.GetString(-508883831))
 
     End Sub
@@ -103,9 +103,9 @@ Public Class EventFrm
 
     Private Sub InitFrmCntrl()
 
-        '  Add list items to batteryBox
+        '  Add list items to SeriesBox
         '
-        Me.SeriesComboBox2.AddSeriesItems()
+        Me.SeriesBox.AddSeriesItems()
 
         '  Disable editing of several fields
         '
@@ -118,7 +118,7 @@ Public Class EventFrm
         '
         Me.EventPictureBox.Visible = False
 
-        Me.EventDateNoteLabel2.Visible = False
+        Me.EventNoteLabel.Visible = False
 
     End Sub
 
@@ -131,8 +131,8 @@ Public Class EventFrm
 
         ' A run time of zero seconds is stored as null. On load, a null run time is skipped and
         ' the box keeps the zero it was given at design time.
-        If Me.RunTimeMaskBox2.GetTotalSeconds() <> 0 Then
-            Me.m_drEvent(StringLookup.GetString(-508886436)) = Me.RunTimeMaskBox2.GetTotalSeconds()
+        If Me.RunTimeBox.GetTotalSeconds() <> 0 Then
+            Me.m_drEvent(StringLookup.GetString(-508886436)) = Me.RunTimeBox.GetTotalSeconds()
         Else
             Me.m_drEvent(StringLookup.GetString(-508886436)) = System.DBNull.Value
         End If
@@ -145,24 +145,24 @@ Public Class EventFrm
             Me.m_drEvent(StringLookup.GetString(-508886445)) = System.DBNull.Value
         End If
 
-        If Me.TemperatureTextBox2.Text <> String.Empty Then
-            Me.m_drEvent(StringLookup.GetString(-508886431)) = Me.TemperatureTextBox2.Text
+        If Me.TemperatureTextBox.Text <> String.Empty Then
+            Me.m_drEvent(StringLookup.GetString(-508886431)) = Me.TemperatureTextBox.Text
         Else
             Me.m_drEvent(StringLookup.GetString(-508886431)) = System.DBNull.Value
         End If
 
-        '  Battery model
+        '  Series
         '
         Me.m_drEvent(StringLookup.GetString(-508886393)) = System.DBNull.Value
 
         ' The blank series item is never written, so its value "0" never reaches the row; a blank
         ' selection leaves the null set above.
-        If Not Me.SeriesComboBox2.Text = String.Empty Then Me.m_drEvent(StringLookup.GetString(-508886393)) = CType(Me.SeriesComboBox2.SelectedItem, ComboItem).GetId
+        If Not Me.SeriesBox.Text = String.Empty Then Me.m_drEvent(StringLookup.GetString(-508886393)) = CType(Me.SeriesBox.SelectedItem, ComboItem).GetId
 
-        '  If no model is specified for this event type
-        '  set the default battery model
+        '  If no series is chosen for a charge event
+        '  set series 1
         '
-        If Me.SeriesComboBox2.Text = String.Empty And Me.m_drEvent(StringLookup.GetString(-508885946)) = StringLookup.GetString(-508883831) Then
+        If Me.SeriesBox.Text = String.Empty And Me.m_drEvent(StringLookup.GetString(-508885946)) = StringLookup.GetString(-508883831) Then
             Me.m_drEvent(StringLookup.GetString(-508886393)) = 1
         End If
 
@@ -200,8 +200,8 @@ Public Class EventFrm
 
         '  Number of accumulated cycles
         '
-        If Me.CyclesLabel2.Text <> String.Empty Then
-            Me.m_drEvent(StringLookup.GetString(-508886413)) = Me.CyclesLabel2.Text.Trim
+        If Me.CyclesLabel.Text <> String.Empty Then
+            Me.m_drEvent(StringLookup.GetString(-508886413)) = Me.CyclesLabel.Text.Trim
         Else
             Me.m_drEvent(StringLookup.GetString(-508886413)) = System.DBNull.Value
         End If
