@@ -4,7 +4,7 @@ Public Class BatteryFrm
     ''' Runs on Load, so the lists and the mode-dependent fields are filled before the form first
     ''' appears.
     ''' </summary>
-    Private Sub Me_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub BatteryFrm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         GetCopyItem()
 
@@ -13,7 +13,7 @@ Public Class BatteryFrm
     ''' <summary>
     ''' Any OpenMode other than Insert or Update does nothing and leaves the dialog open.
     ''' </summary>
-    Private Sub OKButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateButton.Click
+    Private Sub UpdateButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateButton.Click
 
         Select Case OpenMode
             Case FormMode.Insert
@@ -111,10 +111,10 @@ Public Class BatteryFrm
         DataStore.Database.Tables(StringLookup.GetString(-508883511)).AcceptChanges()
         DataStore.RefreshStore()
 
-        ' The field order must match the indexes read in PasteSuper (0 brand through 10 status),
-        ' and PasteSuper splits on "#"c, so this joiner and that character have to agree. Brand and
-        ' price are typed freely, so they are kept escaped and a "#" in them cannot shift the
-        ' fields. The code is not stored, so a paste never fills CodeBox.
+        ' The field order must match the indexes read in PasteButton_Click (0 brand through 10
+        ' status), and PasteButton_Click splits on "#"c, so this joiner and that character have to
+        ' agree. Brand and price are typed freely, so they are kept escaped and a "#" in them cannot
+        ' shift the fields. The code is not stored, so a paste never fills CodeBox.
         DataStore.StoredValue = Uri.EscapeDataString(BrandBox.Text) & StringLookup.GetString(-508883447) & _
         CType(TypeBox.SelectedItem, ComboItem).GetId & StringLookup.GetString(-508883447) & _
         CapacityBox.Text & StringLookup.GetString(-508883447) & _
@@ -206,7 +206,7 @@ Public Class BatteryFrm
 
     End Sub
 
-    Private Sub PasteSuper(ByVal e As Object, ByVal EA As EventArgs) Handles PasteButton.Click
+    Private Sub PasteButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PasteButton.Click
         If DataStore.StoredValue <> String.Empty Then
 
             BrandBox.Text = Uri.UnescapeDataString(DataStore.StoredValue.Split("#"c)(0))
@@ -229,13 +229,11 @@ Public Class BatteryFrm
 #Region "Standard Item"
 
     ''' <summary>
-    ''' The dialog's two modes; MainFrm names them addNew and modifyIt.
+    ''' The dialog's two modes.
     ''' </summary>
     Public Enum FormMode
         Insert
         Update
-        addNew = Insert
-        modifyIt = Update
     End Enum
 
     ''' <summary>

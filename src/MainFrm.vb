@@ -348,7 +348,7 @@ Partial Public Class MainFrm
             Exit Sub
         End If
         Using frm As New BatteryFrm
-            frm.OpenMode = BatteryFrm.FormMode.modifyIt
+            frm.OpenMode = BatteryFrm.FormMode.Update
             frm.CurrentCode = Selection
             If frm.ShowDialog() = DialogResult.OK Then
                 RefreshView()
@@ -362,7 +362,7 @@ Partial Public Class MainFrm
 
     Private Sub AddNewBattery()
         Using frm As New BatteryFrm
-            frm.OpenMode = BatteryFrm.FormMode.addNew
+            frm.OpenMode = BatteryFrm.FormMode.Insert
             If frm.ShowDialog() = DialogResult.OK Then
                 RefreshView()
                 Me.BatteriesList.RefreshGrid(Me.ActualModel)

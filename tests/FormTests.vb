@@ -12,7 +12,7 @@ Public Class FormTests
     <Test>
     Public Sub BatteryFrmRefusesTheCodeBeforeTheCycles()
         Using Frm As New BatteryFrm
-            Frm.OpenMode = BatteryFrm.FormMode.addNew
+            Frm.OpenMode = BatteryFrm.FormMode.Insert
             Frm.Show()
             Dim Save As Func(Of List(Of String)) = Function() Dismiss(Sub() Frm.UpdateButton.PerformClick())
             ' The cycles stay empty until the last step, so each code refusal comes first.
