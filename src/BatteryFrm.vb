@@ -189,15 +189,15 @@ Public Class BatteryFrm
                     BrandBox.SelectedIndex = BrandBox.Items.IndexOf(CurrentBatt(0)(StringLookup.GetString(-508883790)))
                 End If
 
-                TypeBox.SelectItemByText(CurrentBatt(0)(StringLookup.GetString(-508883770)))
+                TypeBox.SelectItemById(CurrentBatt(0)(StringLookup.GetString(-508883770)))
                 CapacityBox.Text = DataStore.ConvertToString(CurrentBatt(0)(StringLookup.GetString(-508884214)))
                 DischargeBox.Text = DataStore.ConvertToString(CurrentBatt(0)(StringLookup.GetString(-508884180)))
                 VoltageBox.Text = DataStore.ConvertToString(CurrentBatt(0)(StringLookup.GetString(-508886373)))
                 CellNumberBox.Text = DataStore.ConvertToString(CurrentBatt(0)(StringLookup.GetString(-508879356)))
-                DestinationBox.SelectItemByText(CurrentBatt(0)(StringLookup.GetString(-508883475)))
+                DestinationBox.SelectItemById(CurrentBatt(0)(StringLookup.GetString(-508883475)))
                 CyclesBox.Text = CurrentBatt(0)(StringLookup.GetString(-508883778))
                 PurchaseBox.Text = DataStore.ConvertToString(CurrentBatt(0)(StringLookup.GetString(-508884154)))
-                StatusBox.SelectItemByText(CurrentBatt(0)(StringLookup.GetString(-508883857)))
+                StatusBox.SelectItemById(CurrentBatt(0)(StringLookup.GetString(-508883857)))
                 PriceBox.Text = DataStore.ConvertToString(CurrentBatt(0)(StringLookup.GetString(-508884137)))
         End Select
 
@@ -210,16 +210,16 @@ Public Class BatteryFrm
         If DataStore.StoredValue <> String.Empty Then
 
             BrandBox.Text = Uri.UnescapeDataString(DataStore.StoredValue.Split("#"c)(0))
-            TypeBox.SelectItemByText(DataStore.StoredValue.Split("#"c)(1))
+            TypeBox.SelectItemById(DataStore.StoredValue.Split("#"c)(1))
             CapacityBox.Text = DataStore.StoredValue.Split("#"c)(2)
             DischargeBox.Text = DataStore.StoredValue.Split("#"c)(3)
             VoltageBox.Text = DataStore.StoredValue.Split("#"c)(4)
             CellNumberBox.Text = DataStore.StoredValue.Split("#"c)(5)
-            DestinationBox.SelectItemByText(DataStore.StoredValue.Split("#"c)(6))
+            DestinationBox.SelectItemById(DataStore.StoredValue.Split("#"c)(6))
             CyclesBox.Text = DataStore.StoredValue.Split("#"c)(7)
             PurchaseBox.Value = DataStore.StoredValue.Split("#"c)(8)
             PriceBox.Text = Uri.UnescapeDataString(DataStore.StoredValue.Split("#"c)(9))
-            StatusBox.SelectItemByText(DataStore.StoredValue.Split("#"c)(10))
+            StatusBox.SelectItemById(DataStore.StoredValue.Split("#"c)(10))
             CodeBox.Focus()
 
         End If

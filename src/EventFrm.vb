@@ -17,7 +17,7 @@ Public Class EventFrm
 
     Private Sub EventFrm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        ' InitFrmCntrl must run first, because ShowFrm selects a series by text and needs the
+        ' InitFrmCntrl must run first, because ShowFrm selects a series by its id and needs the
         ' series items already in the list.
         Call InitFrmCntrl()
         Call ShowFrm()
@@ -79,13 +79,13 @@ Public Class EventFrm
         '  Load the common attributes of events
         '
         Me.EventDatePicker.Value = CDate(Me.m_drEvent(StringLookup.GetString(-508886453)))
-        Me.EventComboBox.SelectItemByText(CStr(m_drEvent(StringLookup.GetString(-508885946))))
+        Me.EventComboBox.SelectItemById(CStr(m_drEvent(StringLookup.GetString(-508885946))))
 
         If Not (Me.m_drEvent(StringLookup.GetString(-508886436)) Is System.DBNull.Value) Then Me.RunTimeBox.SetTotalSeconds(CInt(Me.m_drEvent(StringLookup.GetString(-508886436))))
         Me.TemperatureTextBox.Text = DataStore.ConvertToString(Me.m_drEvent(StringLookup.GetString(-508886431)))
         If Not (Me.m_drEvent(StringLookup.GetString(-508886445)) Is System.DBNull.Value) Then Me.ModelComboBox.SelectedIndex = Me.ModelComboBox.FindStringExact(CStr(Me.m_drEvent(StringLookup.GetString(-508886445))))
 
-        If Not (Me.m_drEvent(StringLookup.GetString(-508886393)) Is System.DBNull.Value) Then Me.SeriesBox.SelectItemByText(CStr(Me.m_drEvent(StringLookup.GetString(-508886393))))
+        If Not (Me.m_drEvent(StringLookup.GetString(-508886393)) Is System.DBNull.Value) Then Me.SeriesBox.SelectItemById(CStr(Me.m_drEvent(StringLookup.GetString(-508886393))))
 
         Me.VoltageTextBox.Text = DataStore.ConvertToString(Me.m_drEvent(StringLookup.GetString(-508886373)))
         Me.ChargingTextBox.Text = DataStore.ConvertToString(Me.m_drEvent(StringLookup.GetString(-508886360)))

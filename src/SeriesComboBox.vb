@@ -1,13 +1,12 @@
 Public Class SeriesComboBox
     Inherits System.Windows.Forms.ComboBox
 
-    Public Sub SelectItemByText(ByVal ItemText As String)
+    Public Sub SelectItemById(ByVal Id As String)
         Dim Item As ComboItem
 
-        ' Callers pass a stored id, so the items are matched on their id. Every item must be a
-        ' ComboItem; when several match, the last one wins.
+        ' Every item must be a ComboItem; when several match, the last one wins.
         For Each Item In Me.Items
-            If (Item.GetId() = ItemText) Then
+            If (Item.GetId() = Id) Then
                 Me.SelectedItem = Item
             End If
         Next

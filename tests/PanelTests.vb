@@ -155,7 +155,7 @@ Public Class PanelTests
         AddEvent(5, "S2", 777, "AGM 12V", "2")
         ShowBattery("S1")
         Details.ChartModelBox.SelectedIndex = 1
-        Details.SeriesBox.SelectItemByText("2")
+        Details.SeriesBox.SelectItemById("2")
 
         Dim Charted As List(Of DataSeries) = CType(GetType(ChartControl).GetField("_colections", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Details.MyChart), List(Of DataSeries))
         Assert.That(Charted.Count, [Is].EqualTo(1))

@@ -107,16 +107,16 @@ Public Class RuleTests
     End Sub
 
     <Test>
-    Public Sub SelectItemByTextChoosesTheItemWithTheStoredId()
+    Public Sub SelectItemByIdChoosesTheItemWithTheStoredId()
         Dim List As New SeriesComboBox
         List.AddSeriesItems()
-        List.SelectItemByText("3")
+        List.SelectItemById("3")
         Assert.That(List.SelectedIndex, [Is].EqualTo(3))
         ' An id that no item has leaves the choice as it was.
-        List.SelectItemByText("9")
+        List.SelectItemById("9")
         Assert.That(List.SelectedIndex, [Is].EqualTo(3))
         ' Matched on the id, not on the shown text.
-        List.SelectItemByText(Field(-508886991))
+        List.SelectItemById(Field(-508886991))
         Assert.That(List.SelectedIndex, [Is].EqualTo(3))
     End Sub
 
