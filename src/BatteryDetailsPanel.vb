@@ -74,7 +74,7 @@ Partial Public Class BatteryDetailsPanel
     ''' </summary>
     Public Sub LoadValues(ByVal Node As TreeNode)
         Dim Battery As DataRow = FindBattery(Node)
-        Dim Listed As DataTable = DataStore.Database.Tables(MainFrm.FNModels).Clone
+        Dim Listed As DataTable = DataStore.Database.Tables(MainFrm.FNEvents).Clone
 
         CurrentNode = Node
         CodeLabel.Text = DataStore.ConvertToString(Node.Tag)
@@ -177,7 +177,7 @@ Partial Public Class BatteryDetailsPanel
     ''' Charged the charge, Discharge and Storage the other two types in their list's order.
     ''' </summary>
     Private Sub RecordEvent(ByVal sender As Object, ByVal e As System.EventArgs) Handles DischargeButton.Click, StorageButton.Click, ChargedButton.Click
-        Dim Events As DataTable = DataStore.Database.Tables(MainFrm.FNModels)
+        Dim Events As DataTable = DataStore.Database.Tables(MainFrm.FNEvents)
         Dim NewEvent As DataRow = Events.NewRow
         Dim LastId As Integer = 0
 
@@ -272,7 +272,7 @@ Partial Public Class BatteryDetailsPanel
     ''' </summary>
     Private Function FindEvents(ByVal Node As TreeNode) As List(Of DataRow)
         Dim Events As New List(Of DataRow)
-        For Each BatteryEvent As DataRow In DataStore.Database.Tables(MainFrm.FNModels).Select(String.Empty, "indEvent")
+        For Each BatteryEvent As DataRow In DataStore.Database.Tables(MainFrm.FNEvents).Select(String.Empty, "indEvent")
             If DataStore.ConvertToString(BatteryEvent(My.Resources.IdColumn)) = DataStore.ConvertToString(Node.Tag) Then
                 Events.Add(BatteryEvent)
             End If

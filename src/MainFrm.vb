@@ -9,10 +9,9 @@ Partial Public Class MainFrm
 
     ' The battery table and the event table, by the lookups BatteryFrm and EventFrm use for them.
     Public Shared ReadOnly FNBatteries As String = StringLookup.GetString(-508883511)
-    Public Shared ReadOnly FNModels As String = StringLookup.GetString(-508885808)
+    Public Shared ReadOnly FNEvents As String = StringLookup.GetString(-508885808)
     ' The model list that ModelFrm edits, ItemListView lists and the tree shows under Models.
-    Public Const FNModelsList As String = "tblMessages"
-    Public Const TblModels As String = FNModelsList
+    Public Const TblModels As String = "tblMessages"
     Public Const ModelCol As String = "Description"
     Public Const ModelTypeCol As String = "Type"
     Public Const ChgInvalidInput As String = "This model name is not allowed."
@@ -214,12 +213,12 @@ Partial Public Class MainFrm
         ' Quotes are doubled so the filter literal stays valid. For example, O'Neil becomes
         ' 'O''Neil'. Select returns an array, so deleting rows inside the loop does not disturb
         ' the enumeration.
-        For Each row In DataStore.Database.Tables(FNModels).Select("MODEL_ID = '" & Selection.Replace("'", "''") & "'")
+        For Each row In DataStore.Database.Tables(FNEvents).Select("MODEL_ID = '" & Selection.Replace("'", "''") & "'")
             row.Delete()
         Next row
         ' AcceptChanges after Delete removes the marked rows from the table before RefreshStore
         ' runs.
-        DataStore.Database.Tables(FNModels).AcceptChanges()
+        DataStore.Database.Tables(FNEvents).AcceptChanges()
         For Each row In DataStore.Database.Tables(FNBatteries).Select("MODEL_ID = '" & Selection.Replace("'", "''") & "'")
             row.Delete()
         Next row
@@ -292,7 +291,7 @@ Partial Public Class MainFrm
             End Select
         Next b
         Dim NodeYY As TreeNode
-        For Each b In DataStore.Database.Tables(FNModelsList).Rows
+        For Each b In DataStore.Database.Tables(TblModels).Rows
             NodeYY = New TreeNode
             NodeYY.Text = CStr(b(My.Resources.ModelDescriptionField))
             NodeYY.Tag = My.Resources.BmDataSuffix & b("MsgID")

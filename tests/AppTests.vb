@@ -210,10 +210,10 @@ Public Class AppTests
             Dim Ids = Function(Table As String) DataStore.Database.Tables(Table).Rows.Cast(Of DataRow).Select(Function(Row) Row(My.Resources.IdColumn))
 
             Assert.That(Dismiss(Sub() Frm.DeleteItem.PerformClick(), DialogResult.No), [Is].EqualTo({"Delete the battery SRV-7 and all its events?"}))
-            Assert.That(Ids(MainFrm.FNModels), [Is].EqualTo({"SRV-7", "SGL-3", "SRV-7"}))
+            Assert.That(Ids(MainFrm.FNEvents), [Is].EqualTo({"SRV-7", "SGL-3", "SRV-7"}))
             Dismiss(Sub() Frm.DeleteButton.PerformClick(), DialogResult.Yes)
             Assert.That(Ids(MainFrm.FNBatteries), [Is].EqualTo({"SGL-3"}))
-            Assert.That(Ids(MainFrm.FNModels), [Is].EqualTo({"SGL-3"}))
+            Assert.That(Ids(MainFrm.FNEvents), [Is].EqualTo({"SGL-3"}))
             Assert.That(Frm.BatteryTreeView.Nodes(0).Nodes(0).Nodes.Count, [Is].EqualTo(0))
             Assert.That(Frm.BatteryTreeView.SelectedNode, [Is].SameAs(Frm.BatteryTreeView.Nodes(0)))
             Assert.That(IO.File.ReadAllText(DataStore.FilePath), Does.Not.Contain("SRV-7").And.Contain("SGL-3"))

@@ -104,7 +104,7 @@ Public Class PanelTests
         Details.NoteBox.Text = " after storage "
         Details.ChargedButton.PerformClick()
 
-        Dim Recorded As DataRow = DataStore.Database.Tables(MainFrm.FNModels).Select("indEvent = 5")(0)
+        Dim Recorded As DataRow = DataStore.Database.Tables(MainFrm.FNEvents).Select("indEvent = 5")(0)
         Assert.That(Recorded(My.Resources.IdColumn), [Is].EqualTo("S1"))
         Assert.That(Recorded(Field(-508885946)), [Is].EqualTo(Field(-508883831)))
         Assert.That(Recorded(Field(-508886393)), [Is].EqualTo("1"))
@@ -126,7 +126,7 @@ Public Class PanelTests
         ShowBattery("S1")
         Details.DischargeButton.PerformClick()
         Details.StorageButton.PerformClick()
-        Dim Events As DataRow() = DataStore.Database.Tables(MainFrm.FNModels).Select(String.Empty, "indEvent")
+        Dim Events As DataRow() = DataStore.Database.Tables(MainFrm.FNEvents).Select(String.Empty, "indEvent")
         Assert.That(Events.Select(Function(Row) Row(Field(-508885946))), [Is].EqualTo({Field(-508883869), Field(-508883824)}))
         Assert.That(Events.Select(Function(Row) Row(Field(-508886393))), [Is].EqualTo({DBNull.Value, DBNull.Value}))
     End Sub

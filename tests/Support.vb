@@ -50,7 +50,7 @@ Public Module Support
         Batteries.Columns.Add(My.Resources.BatteryTypeField)
         Batteries.Columns.Add(My.Resources.StateField)
 
-        Dim Events As DataTable = DataStore.Database.Tables.Add(MainFrm.FNModels)
+        Dim Events As DataTable = DataStore.Database.Tables.Add(MainFrm.FNEvents)
         Events.Columns.Add("indEvent", GetType(Integer))
         Events.Columns.Add(Field(-508886453), GetType(Date))
         Events.Columns.Add(My.Resources.IdColumn)
@@ -88,7 +88,7 @@ Public Module Support
 
     Public Sub AddEvent(ByVal Id As Integer, ByVal Code As String, ByVal RunTime As Object, _
             Optional ByVal Model As Object = Nothing, Optional ByVal Series As Object = Nothing)
-        Dim NewEvent As DataRow = DataStore.Database.Tables(MainFrm.FNModels).NewRow
+        Dim NewEvent As DataRow = DataStore.Database.Tables(MainFrm.FNEvents).NewRow
         NewEvent("indEvent") = Id
         NewEvent(Field(-508886453)) = New Date(2026, 1, Id)
         NewEvent(My.Resources.IdColumn) = Code
@@ -96,7 +96,7 @@ Public Module Support
         NewEvent(Field(-508886436)) = If(RunTime, DBNull.Value)
         NewEvent(Field(-508886445)) = If(Model, DBNull.Value)
         NewEvent(Field(-508886393)) = If(Series, DBNull.Value)
-        DataStore.Database.Tables(MainFrm.FNModels).Rows.Add(NewEvent)
+        DataStore.Database.Tables(MainFrm.FNEvents).Rows.Add(NewEvent)
     End Sub
 
     ''' <summary>
