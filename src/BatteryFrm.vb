@@ -76,14 +76,14 @@ Public Class BatteryFrm
             ' Duplicate codes are checked only on insert. Update reuses the first row matching the
             ' same filter; CodeBox is read-only in that mode, so the code still names the loaded
             ' row.
-            If DataStore.Database.Tables(StringLookup.GetString(-508883511)).Select(StringLookup.GetString(-508885774) & CodeBox.Text & StringLookup.GetString(-508886269)).Length > 0 Then
+            If DataStore.Database.Tables(MainFrm.FNBatteries).Select(StringLookup.GetString(-508885774) & CodeBox.Text & StringLookup.GetString(-508886269)).Length > 0 Then
                 MsgBox(DataStore.Identity(StringLookup.GetString(-508881359)), MsgBoxStyle.Exclamation, Me.Text)
                 CodeBox.Focus()
                 Return False
             End If
-            NewRow = DataStore.Database.Tables(StringLookup.GetString(-508883511)).NewRow
+            NewRow = DataStore.Database.Tables(MainFrm.FNBatteries).NewRow
         Else
-            NewRow = DataStore.Database.Tables(StringLookup.GetString(-508883511)).Select(StringLookup.GetString(-508885774) & CodeBox.Text & StringLookup.GetString(-508886269))(0)
+            NewRow = DataStore.Database.Tables(MainFrm.FNBatteries).Select(StringLookup.GetString(-508885774) & CodeBox.Text & StringLookup.GetString(-508886269))(0)
         End If
 
         NewRow(StringLookup.GetString(-508883490)) = CodeBox.Text
@@ -104,11 +104,11 @@ Public Class BatteryFrm
         NewRow(StringLookup.GetString(-508883857)) = CType(StatusBox.SelectedItem, ComboItem).GetId
 
         If InsertMode Then
-            DataStore.Database.Tables(StringLookup.GetString(-508883511)).Rows.Add(NewRow)
+            DataStore.Database.Tables(MainFrm.FNBatteries).Rows.Add(NewRow)
         End If
 
         ' AcceptChanges clears the Added or Modified state of the row before RefreshStore runs.
-        DataStore.Database.Tables(StringLookup.GetString(-508883511)).AcceptChanges()
+        DataStore.Database.Tables(MainFrm.FNBatteries).AcceptChanges()
         DataStore.RefreshStore()
 
         ' The field order must match the indexes read in PasteButton_Click (0 brand through 10
@@ -176,7 +176,7 @@ Public Class BatteryFrm
                 Me.Text = DataStore.Identity(StringLookup.GetString(-508881628))
                 CodeBox.ReadOnly = True
                 UpdateButton.Text = DataStore.Identity(StringLookup.GetString(-508881613))
-                Dim CurrentBatt() As DataRow = DataStore.Database.Tables(StringLookup.GetString(-508883511)).Select(StringLookup.GetString(-508885774) & CurrentCode & StringLookup.GetString(-508886269))
+                Dim CurrentBatt() As DataRow = DataStore.Database.Tables(MainFrm.FNBatteries).Select(StringLookup.GetString(-508885774) & CurrentCode & StringLookup.GetString(-508886269))
                 CodeBox.Text = CurrentBatt(0)(StringLookup.GetString(-508883490))
                 Dim BrandIndex As Integer = BrandBox.Items.IndexOf(CurrentBatt(0)(StringLookup.GetString(-508883790)))
 

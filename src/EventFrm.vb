@@ -52,7 +52,7 @@ Public Class EventFrm
 
         '  Select record with specific event ID
         '
-        Me.m_drEvent = DataStore.Database.Tables(StringLookup.GetString(-508885808)).Select(sel)(0)
+        Me.m_drEvent = DataStore.Database.Tables(MainFrm.FNEvents).Select(sel)(0)
 
         '  Add list items to EventComboBox
         '
@@ -210,7 +210,7 @@ Public Class EventFrm
         ' modified state, so a data adapter would no longer see this row as changed.
         Me.m_drEvent.AcceptChanges()
 
-        DataStore.Database.Tables(StringLookup.GetString(-508885808)).AcceptChanges()
+        DataStore.Database.Tables(MainFrm.FNEvents).AcceptChanges()
 
         Call DataStore.RefreshStore()
 

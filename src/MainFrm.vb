@@ -7,7 +7,7 @@ Partial Public Class MainFrm
     Private WithEvents ModelInfo As New TimeReportView
     Private ActualModel As String
 
-    ' The battery table and the event table, by the lookups BatteryFrm and EventFrm use for them.
+    ' The battery table and the event table, which BatteryFrm and EventFrm write.
     Public Shared ReadOnly FNBatteries As String = StringLookup.GetString(-508883511)
     Public Shared ReadOnly FNEvents As String = StringLookup.GetString(-508885808)
     ' The model list that ModelFrm edits, ItemListView lists and the tree shows under Models.
