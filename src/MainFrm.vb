@@ -25,7 +25,7 @@ Partial Public Class MainFrm
         ' UseSharedFolder is true when the OS version string contains "nt" in any case, e.g.
         ' "Microsoft Windows NT 5.1.2600 Service Pack 2".
         DataStore.UseSharedFolder = System.Environment.OSVersion.ToString.ToLower.Contains("nt")
-        DataStore.FileBaseName = CStr(IIf(DataStore.UseSharedFolder, "\BATTERIES_DB\", "\BATTERIES_DB\"))
+        DataStore.FileBaseName = "\BATTERIES_DB\"
         'If the application isn't registered...
         If Not DataStore.Cache.IsRegistered() Then
             ' End stops the process here, so ReadConfig never runs and no table is loaded.
@@ -125,10 +125,10 @@ Partial Public Class MainFrm
     End Sub
 
     Private Sub EditModels(ByVal sender As Object, ByVal e As System.EventArgs) Handles ModelButton.Click, ModelItem.Click
-        Using mod_ As New ModelFrm
+        Using Models As New ModelFrm
             ' Model changes feed the tree, the model list and the detail combos, so all three are
             ' reloaded. Cancel leaves them untouched.
-            If mod_.ShowDialog() = DialogResult.OK Then
+            If Models.ShowDialog() = DialogResult.OK Then
                 RefreshView()
                 Me.ModelsList.LoadItems()
                 Me.BatteryInfo.LoadCombos()
@@ -234,9 +234,9 @@ Partial Public Class MainFrm
     ''' Refresh the TreeView with the actual batteries system
     ''' </summary>
     Private Sub RefreshView()
-        Dim b As DataRow
+        Dim Row As DataRow
         ' With As New, each of the five names gets its own TreeNode instance.
-        Dim NodeMain, NodeBatteries, NodeSingle, NodeRemoved, NodeModels As New TreeNode
+        Dim NodeMain, NodeServer, NodeSingle, NodeRemoved, NodeModels As New TreeNode
 
         'Clean up the tree
         Me.BatteryTreeView.Nodes.Clear()
@@ -246,9 +246,9 @@ Partial Public Class MainFrm
         NodeMain.ImageIndex = 0
         NodeMain.Tag = My.Resources.SingleBatteriesTag
 
-        NodeBatteries.Text = My.Resources.BatteriesServersNodeCaption
-        NodeBatteries.ImageIndex = 0
-        NodeBatteries.Tag = My.Resources.ServerBatteriesTag
+        NodeServer.Text = My.Resources.BatteriesServersNodeCaption
+        NodeServer.ImageIndex = 0
+        NodeServer.Tag = My.Resources.ServerBatteriesTag
 
         NodeSingle.Text = My.Resources.BatteriesNormalNodeCaption
         NodeSingle.ImageIndex = 0
@@ -262,62 +262,62 @@ Partial Public Class MainFrm
         NodeModels.ImageIndex = 4
         NodeModels.Tag = My.Resources.ModelsTag
 
-        Dim NodeXX As TreeNode
+        Dim NodeBattery As TreeNode
 
-        For Each b In DataStore.Database.Tables(FNBatteries).Rows
-            NodeXX = New TreeNode
-            NodeXX.Text = CStr(b(My.Resources.IdColumn))
-            NodeXX.Tag = b(My.Resources.IdColumn)
+        For Each Row In DataStore.Database.Tables(FNBatteries).Rows
+            NodeBattery = New TreeNode
+            NodeBattery.Text = CStr(Row(My.Resources.IdColumn))
+            NodeBattery.Tag = Row(My.Resources.IdColumn)
             ' A state matching none of the three values keeps the tree's default image, index 0.
-            Select Case b(My.Resources.StateField)
+            Select Case Row(My.Resources.StateField)
                 Case My.Resources.GreenStateValue
-                    NodeXX.ImageIndex = 1
-                    NodeXX.SelectedImageIndex = 1
+                    NodeBattery.ImageIndex = 1
+                    NodeBattery.SelectedImageIndex = 1
                 Case My.Resources.YellowStateValue
-                    NodeXX.ImageIndex = 2
-                    NodeXX.SelectedImageIndex = 2
+                    NodeBattery.ImageIndex = 2
+                    NodeBattery.SelectedImageIndex = 2
                 Case My.Resources.RedStateValue
-                    NodeXX.ImageIndex = 3
-                    NodeXX.SelectedImageIndex = 3
+                    NodeBattery.ImageIndex = 3
+                    NodeBattery.SelectedImageIndex = 3
             End Select
             ' A battery whose type matches none of the three cases is left out of the tree.
-            Select Case b(My.Resources.BatteryTypeField)
+            Select Case Row(My.Resources.BatteryTypeField)
                 Case My.Resources.ServerBattery
-                    NodeBatteries.Nodes.Add(NodeXX)
+                    NodeServer.Nodes.Add(NodeBattery)
                 Case My.Resources.SingleBattery
-                    NodeSingle.Nodes.Add(NodeXX)
+                    NodeSingle.Nodes.Add(NodeBattery)
                 Case My.Resources.RemovedBattery
-                    NodeRemoved.Nodes.Add(NodeXX)
+                    NodeRemoved.Nodes.Add(NodeBattery)
             End Select
-        Next b
-        Dim NodeYY As TreeNode
-        For Each b In DataStore.Database.Tables(TblModels).Rows
-            NodeYY = New TreeNode
-            NodeYY.Text = CStr(b(My.Resources.ModelDescriptionField))
-            NodeYY.Tag = My.Resources.BmDataSuffix & b("MsgID")
-            Select Case b(My.Resources.BatteryTypeField)
+        Next Row
+        Dim NodeModel As TreeNode
+        For Each Row In DataStore.Database.Tables(TblModels).Rows
+            NodeModel = New TreeNode
+            NodeModel.Text = CStr(Row(My.Resources.ModelDescriptionField))
+            NodeModel.Tag = My.Resources.BmDataSuffix & Row("MsgID")
+            Select Case Row(My.Resources.BatteryTypeField)
                 Case My.Resources.HHBattery
-                    NodeYY.ImageIndex = 4
-                    NodeYY.SelectedImageIndex = 4
+                    NodeModel.ImageIndex = 4
+                    NodeModel.SelectedImageIndex = 4
                 Case My.Resources.NBBattery
-                    NodeYY.ImageIndex = 5
-                    NodeYY.SelectedImageIndex = 5
+                    NodeModel.ImageIndex = 5
+                    NodeModel.SelectedImageIndex = 5
                 Case My.Resources.GreenStateValue
-                    NodeYY.ImageIndex = 6
-                    NodeYY.SelectedImageIndex = 6
+                    NodeModel.ImageIndex = 6
+                    NodeModel.SelectedImageIndex = 6
                 Case My.Resources.VideoBattery
-                    NodeYY.ImageIndex = 7
-                    NodeYY.SelectedImageIndex = 7
+                    NodeModel.ImageIndex = 7
+                    NodeModel.SelectedImageIndex = 7
                 Case My.Resources.RackBattery
-                    NodeYY.ImageIndex = 8
-                    NodeYY.SelectedImageIndex = 8
+                    NodeModel.ImageIndex = 8
+                    NodeModel.SelectedImageIndex = 8
                 Case My.Resources.SwitchBattery
-                    NodeYY.ImageIndex = 9
-                    NodeYY.SelectedImageIndex = 9
+                    NodeModel.ImageIndex = 9
+                    NodeModel.SelectedImageIndex = 9
             End Select
-            NodeModels.Nodes.Add(NodeYY)
-        Next b
-        NodeMain.Nodes.Add(NodeBatteries)
+            NodeModels.Nodes.Add(NodeModel)
+        Next Row
+        NodeMain.Nodes.Add(NodeServer)
         NodeMain.Nodes.Add(NodeSingle)
         NodeMain.Nodes.Add(NodeRemoved)
         NodeMain.Nodes.Add(NodeModels)
