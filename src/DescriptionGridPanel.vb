@@ -26,9 +26,9 @@ Partial Public Class DescriptionGridPanel
         Select Case Tag
             Case My.Resources.ServerBatteriesTag
                 Category = My.Resources.ServerBattery
-            Case My.Resources.RemovedBatteriesTag
+            Case My.Resources.SingleBatteriesTag
                 Category = My.Resources.SingleBattery
-            Case My.Resources.MoreDataBatteriesTag
+            Case My.Resources.RemovedBatteriesTag
                 Category = My.Resources.RemovedBattery
         End Select
 

@@ -53,10 +53,10 @@ Partial Public Class MainFrm
         ' Tags are compared with resource strings. Category tags show the grid, the models tag
         ' shows the model list, and anything else is either a model node or a battery id.
         Select Case e.Node.Tag
-            Case My.Resources.SingleBatteriesTag, _
+            Case My.Resources.AllBatteriesTag, _
                 My.Resources.ServerBatteriesTag, _
-                My.Resources.RemovedBatteriesTag, _
-                My.Resources.MoreDataBatteriesTag
+                My.Resources.SingleBatteriesTag, _
+                My.Resources.RemovedBatteriesTag
                 BatteriesList.Visible = True
                 Me.BatteryInfo.Visible = False
                 Me.ModelsList.Visible = False
@@ -68,9 +68,9 @@ Partial Public Class MainFrm
                 Me.BatteryInfo.Visible = False
                 Me.ModelInfo.Visible = False
             Case Else
-                ' Model nodes get their Tag as BmDataSuffix plus the model's MsgID in RefreshView.
+                ' Model nodes get their Tag as ModelTagPrefix plus the model's MsgID in RefreshView.
                 ' This prefix is the only thing that separates them from battery ids.
-                If e.Node.Tag.ToString.StartsWith(My.Resources.BmDataSuffix) Then
+                If e.Node.Tag.ToString.StartsWith(My.Resources.ModelTagPrefix) Then
                     Me.ModelInfo.Visible = True
                     Me.ModelsList.Visible = False
                     Me.BatteriesList.Visible = False
@@ -191,10 +191,10 @@ Partial Public Class MainFrm
         ' Nothing selected and the four category nodes both end in the same refusal message.
         If Me.BatteryTreeView.SelectedNode Is Nothing Then
             DeleteIt = False
-        ElseIf Me.BatteryTreeView.SelectedNode.Tag.ToString = My.Resources.SingleBatteriesTag Or _
+        ElseIf Me.BatteryTreeView.SelectedNode.Tag.ToString = My.Resources.AllBatteriesTag Or _
                 Me.BatteryTreeView.SelectedNode.Tag.ToString = My.Resources.ServerBatteriesTag Or _
-                Me.BatteryTreeView.SelectedNode.Tag.ToString = My.Resources.RemovedBatteriesTag Or _
-                Me.BatteryTreeView.SelectedNode.Tag.ToString() = My.Resources.MoreDataBatteriesTag Then
+                Me.BatteryTreeView.SelectedNode.Tag.ToString = My.Resources.SingleBatteriesTag Or _
+                Me.BatteryTreeView.SelectedNode.Tag.ToString() = My.Resources.RemovedBatteriesTag Then
             DeleteIt = False
         End If
 
@@ -244,7 +244,7 @@ Partial Public Class MainFrm
         'Set up the basic tree structure
         NodeMain.Text = My.Resources.MainNodeCaption
         NodeMain.ImageIndex = 0
-        NodeMain.Tag = My.Resources.SingleBatteriesTag
+        NodeMain.Tag = My.Resources.AllBatteriesTag
 
         NodeServer.Text = My.Resources.BatteriesServersNodeCaption
         NodeServer.ImageIndex = 0
@@ -252,11 +252,11 @@ Partial Public Class MainFrm
 
         NodeSingle.Text = My.Resources.BatteriesNormalNodeCaption
         NodeSingle.ImageIndex = 0
-        NodeSingle.Tag = My.Resources.RemovedBatteriesTag
+        NodeSingle.Tag = My.Resources.SingleBatteriesTag
 
         NodeRemoved.Text = My.Resources.BatteriesRemovedNodeCaption
         NodeRemoved.ImageIndex = 0
-        NodeRemoved.Tag = My.Resources.MoreDataBatteriesTag
+        NodeRemoved.Tag = My.Resources.RemovedBatteriesTag
 
         NodeModels.Text = My.Resources.ModelsNodeCaption
         NodeModels.ImageIndex = 4
@@ -294,7 +294,7 @@ Partial Public Class MainFrm
         For Each Row In DataStore.Database.Tables(TblModels).Rows
             NodeModel = New TreeNode
             NodeModel.Text = CStr(Row(My.Resources.ModelDescriptionField))
-            NodeModel.Tag = My.Resources.BmDataSuffix & Row("MsgID")
+            NodeModel.Tag = My.Resources.ModelTagPrefix & Row("MsgID")
             Select Case Row(My.Resources.BatteryTypeField)
                 Case My.Resources.HHBattery
                     NodeModel.ImageIndex = 4
@@ -338,11 +338,11 @@ Partial Public Class MainFrm
 
         ' Category nodes and model nodes carry no battery code, so they are refused before
         ' BatteryFrm opens.
-        If Selection = String.Empty Or Selection = My.Resources.SingleBatteriesTag Or _
+        If Selection = String.Empty Or Selection = My.Resources.AllBatteriesTag Or _
             Selection = My.Resources.ServerBatteriesTag Or _
+            Selection = My.Resources.SingleBatteriesTag Or _
             Selection = My.Resources.RemovedBatteriesTag Or _
-            Selection = My.Resources.MoreDataBatteriesTag Or _
-            (Selection.StartsWith(My.Resources.BmDataSuffix)) Then
+            (Selection.StartsWith(My.Resources.ModelTagPrefix)) Then
             MsgBox(DataStore.Identity(My.Resources.NoModifyBatteryMsg), MsgBoxStyle.Exclamation, Me.Text)
             Exit Sub
         End If

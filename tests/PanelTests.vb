@@ -26,8 +26,8 @@ Public Class PanelTests
         Dim Batteries As New DescriptionGridPanel
         Using Frame As Form = Host(Batteries)
             For Each Category As String() In {New String() {My.Resources.ServerBatteriesTag, "S1 S2"}, _
-                                              New String() {My.Resources.RemovedBatteriesTag, "N1"}, _
-                                              New String() {My.Resources.MoreDataBatteriesTag, "R1"}}
+                                              New String() {My.Resources.SingleBatteriesTag, "N1"}, _
+                                              New String() {My.Resources.RemovedBatteriesTag, "R1"}}
                 Batteries.RefreshGrid(Category(0))
                 Assert.That(String.Join(" ", Listed(Batteries.Grid, My.Resources.IdColumn)), [Is].EqualTo(Category(1)), Category(0))
             Next
@@ -38,7 +38,7 @@ Public Class PanelTests
     Public Sub GridListsAllBatteriesForTheRootAndForAnEmptyTag()
         Dim Batteries As New DescriptionGridPanel
         Using Frame As Form = Host(Batteries)
-            For Each Tag As String In {My.Resources.SingleBatteriesTag, String.Empty}
+            For Each Tag As String In {My.Resources.AllBatteriesTag, String.Empty}
                 Batteries.RefreshGrid(Tag)
                 Assert.That(String.Join(" ", Listed(Batteries.Grid, My.Resources.IdColumn)), [Is].EqualTo("S1 N1 S2 R1"), Tag)
             Next

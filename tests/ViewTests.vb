@@ -47,7 +47,7 @@ Public Class ViewTests
         Next
         Dim Report As New TimeReportView
         Using Frame As Form = Host(Report)
-            Report.LoadTimeEntries(New TreeNode With {.Tag = My.Resources.BmDataSuffix & "5"})
+            Report.LoadTimeEntries(New TreeNode With {.Tag = My.Resources.ModelTagPrefix & "5"})
             Assert.That(Report.RuntimeLabel.Text, [Is].EqualTo("1Header.Hours5Time.mm25Time.ss"))
             ' The grid shows the open user entry of message 5 with its own run time.
             Dim Shown As DataView = CType(Report.Grid.DataSource, DataView)
