@@ -157,7 +157,7 @@ Public Class PanelTests
         Details.ChartModelBox.SelectedIndex = 1
         Details.SeriesBox.SelectItemById("2")
 
-        Dim Charted As List(Of DataSeries) = CType(GetType(ChartControl).GetField("_colections", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Details.MyChart), List(Of DataSeries))
+        Dim Charted As List(Of DataSeries) = CType(GetType(ChartControl).GetField("_seriesList", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Details.MyChart), List(Of DataSeries))
         Assert.That(Charted.Count, [Is].EqualTo(1))
         Assert.That(Charted(0).Points.Rows.Cast(Of DataRow).Select(Function(Point) CStr(Point("X")) & ":" & CStr(Point("Y"))), _
             [Is].EqualTo({"1:100", "2:300"}))
