@@ -5,8 +5,8 @@
 Public Class NumericTextBox
     Inherits System.Windows.Forms.TextBox
     Private StrValue As String
-    Private [Integer] As Boolean
-    Private [Decimal] As Boolean
+    Private AllowNegative As Boolean
+    Private AllowDecimal As Boolean
 
     Public Delegate Sub TextValueHandler(ByVal Value As String)
     Public Event TextValue As TextValueHandler
@@ -17,16 +17,15 @@ Public Class NumericTextBox
     ''' <summary>
     ''' The text is saved on focus so LostFocus can compare against it before raising ValueChanged.
     ''' </summary>
-    Private Sub Temperature_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.GotFocus
+    Private Sub NumericTextBox_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.GotFocus
         StrValue = Me.Text
     End Sub
 
-    Private Sub Temperature_Keyspress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
+    Private Sub NumericTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         Dim ValidKey As Boolean = True
 
-        ' [Integer] is the allow-negative switch: when it is set, a single sign key is also
-        ' accepted.
-        If ([Integer]) Then
+        ' When negatives are allowed, a single sign key is also accepted.
+        If (AllowNegative) Then
             'keychar must be a number, point, minus, plus or backspace
             If ((e.KeyChar < "0"c Or e.KeyChar > "9"c) And e.KeyChar <> "."c And e.KeyChar <> "-"c And e.KeyChar <> "+"c And Asc(e.KeyChar) <> 8) Then
                 ValidKey = False
@@ -43,7 +42,7 @@ Public Class NumericTextBox
             End If
 
             'no dot if deciamal values are not allowed
-            If (e.KeyChar = "."c And Not Me.[Decimal]) Then
+            If (e.KeyChar = "."c And Not Me.AllowDecimal) Then
                 ValidKey = False
 
             End If
@@ -60,7 +59,7 @@ Public Class NumericTextBox
                 ValidKey = False
             End If
 
-            If (e.KeyChar = "."c And Not Me.[Decimal]) Then
+            If (e.KeyChar = "."c And Not Me.AllowDecimal) Then
                 ValidKey = False
             End If
 
@@ -72,22 +71,22 @@ Public Class NumericTextBox
     End Sub
 
     Public Function GetAllowNegative() As Boolean
-        Return Me.[Integer]
+        Return Me.AllowNegative
     End Function
 
     Public Sub SetAllowNegative(ByVal value As Boolean)
-        Me.[Integer] = value
+        Me.AllowNegative = value
     End Sub
 
     Public Function GetAllowDecimal() As Boolean
-        Return Me.[Decimal]
+        Return Me.AllowDecimal
     End Function
 
     Public Sub SetAllowDecimal(ByVal value As Boolean)
-        Me.[Decimal] = value
+        Me.AllowDecimal = value
     End Sub
 
-    Private Sub Temperature_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.LostFocus
+    Private Sub NumericTextBox_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.LostFocus
 
         ' Empty text and a lone dot leave without raising ValueChanged.
         If (Me.Text = String.Empty) Then
