@@ -37,7 +37,7 @@ Public Class TimeSpanTextBox
                 Hours = CStr(Value \ 3600)
                 Minutes = CStr((Value - CDbl(Hours) * 3600) \ 60)
                 Seconds = CStr(Value - CDbl(Hours) * 3600 - CDbl(Minutes) * 60)
-                MyBase.Text = Format(CInt(Hours), "00") & "" & Format(CInt(Minutes), "00") & "" & Format(CInt(Seconds), "00")
+                MyBase.Text = Format(CInt(Hours), "00") & Format(CInt(Minutes), "00") & Format(CInt(Seconds), "00")
             End If
         Catch ex As Exception
 
