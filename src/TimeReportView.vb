@@ -49,7 +49,7 @@ Public Class TimeReportView
 
         Dim MsgID As String = aNode.Tag.ToString.Substring(1)
 
-        Dim lngRuntime As Integer
+        Dim IntRuntime As Integer
         Dim oRow As DataRow
         ' Works on a copy, so the added Runtime column and AcceptChanges leave the shared table
         ' untouched.
@@ -60,13 +60,13 @@ Public Class TimeReportView
 
         For Each oRow In oTable.Rows
             If oRow("OKRequest") = "F" AndAlso oRow("ProcTime") IsNot System.DBNull.Value Then
-                lngRuntime = oRow("ProcTime")
+                IntRuntime = oRow("ProcTime")
                 ' Example: 3725 seconds gives 1 hour, 2 minutes and seconds "05"; only the seconds
                 ' are zero-padded.
-                IntHours = lngRuntime \ 3600
-                lngRuntime -= IntHours * 3600
-                IntMinutes = lngRuntime \ 60
-                IntSeconds = lngRuntime - (IntMinutes * 60)
+                IntHours = IntRuntime \ 3600
+                IntRuntime -= IntHours * 3600
+                IntMinutes = IntRuntime \ 60
+                IntSeconds = IntRuntime - (IntMinutes * 60)
                 oRow("Runtime") = IntHours.ToString & DataStore.Identity("Header.Hours") & _
                                   IntMinutes.ToString & DataStore.Identity("Time.mm") & _
                                   IntSeconds.ToString("00") & DataStore.Identity("Time.ss")
