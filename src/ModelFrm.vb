@@ -2,7 +2,7 @@ Public Class ModelFrm
 
     Dim m_OkFlag As Boolean
 
-    Private Sub Model_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ModelFrm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.ModelTypeBox.Items.Add(New ComboItem(DataStore.Identity("Back-up"), "SMG"))
         Me.ModelTypeBox.Items.Add(New ComboItem(DataStore.Identity("Lead Acid"), "DCS"))
         Me.ModelTypeBox.Items.Add(New ComboItem(DataStore.Identity("Nickel Cadmium"), "NIC"))
